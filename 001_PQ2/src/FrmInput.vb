@@ -317,6 +317,10 @@ Public Class FrmInput
 
             ' Fills above half are mirrored about 50, e.g. 70 becomes 30, so the segment search
             ' only handles the smaller segment. varB records the mirror for the height step below.
+            ' The mirror, sleeve full and runner full flags start clear on every calculation.
+            varB = 0
+            a = 0
+            b = 0
             If varPFSS > 50 Then
                 varPFSS = 50 - (varPFSS - 50)
                 varB = 1

@@ -173,6 +173,10 @@ Public Class FrmResult
 
         ' Fills above half are mirrored, so 70 becomes 30, and varB makes the height be measured
         ' from the other side.
+        ' The mirror, sleeve full and runner full flags start clear on every calculation.
+        varB = 0
+        a = 0
+        b = 0
         If varPFSS > 50.0# Then
             varPFSS = 50.0# - (varPFSS - 50.0#)
             varB = 1
