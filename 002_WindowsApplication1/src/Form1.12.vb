@@ -276,7 +276,7 @@ Partial Public Class Form1
                         Case 4
                             Outp = Inp * 3.6E+13
                         Case 5
-                            Outp = Inp * 4.20650096E+8
+                            Outp = Inp * 860.420650096
                         Case 6
                             Outp = Inp * 860420.650095602
                         Case 7

@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' and writes the result to OutputhtTxt. Input text that is not numeric only raises a message
     ''' box.
     ''' </summary>
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         ' When no item is selected, SelectedItem is Nothing and the label ends up blank.
         InputhtLb.Text = InputhtLis.SelectedItem
         OutputhtLb.Text = OutputhtLis.SelectedItem

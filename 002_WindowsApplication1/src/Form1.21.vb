@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' MW, 4 kW, 5 W, 6 kcal/h, 7 kcal/min, 8 kcal/s, 9 cal/s, 10 MJ/s, 11 kJ/s, 12 J/s. Reordering
     ''' or inserting list items without changing the cases gives wrong results with no error.
     ''' </summary>
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         InputhrLb.Text = InputhrLis.SelectedItem
         OutputhrLb.Text = OutputhrLis.SelectedItem
         ' With no item selected, SelectedIndex is -1. No case then matches, and Outp keeps

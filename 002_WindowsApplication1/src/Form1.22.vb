@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' the unit at the selected index of OutputlLis. The conversion is a table lookup on the two
     ''' indices, so the order of items in both lists must match the Case numbers below.
     ''' </summary>
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         ' The labels echo the chosen unit names. They are set before the numeric check, so they
         ' update even when the input is rejected.
         InputlLb.Text = CStr(InputlLis.SelectedItem)
@@ -238,7 +238,7 @@ Partial Public Class Form1
     ''' 10 table (indices 0 to 9). The item order of InputmLis and OutputmLis must match these Case
     ''' numbers.
     ''' </summary>
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         InputmLb.Text = CStr(InputmLis.SelectedItem)
         OutputMlb.Text = CStr(OutputmLis.SelectedItem)
         ' As with length, a list with no selection gives -1, and the last stored Outp is shown

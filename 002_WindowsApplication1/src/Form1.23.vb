@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' index means the same unit in both lists, which is why every diagonal factor is 1. Both lists
     ''' must keep the same item order, and a new unit needs both a new row and a new column.
     ''' </summary>
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         ' The labels are set before validation, so they show the chosen units even when the input
         ' is rejected.
         InputmiLb.Text = InputmiLis.SelectedItem

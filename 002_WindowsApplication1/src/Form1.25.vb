@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         ' The labels and indices are read before the number is checked, so the labels show the
         ' chosen units even when the input is rejected.
         InputpoLb.Text = InputpoLis.SelectedItem 'Get the selected item in Inputpolis

@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Converts the value typed in InputprTxt from the unit picked in InputprLis to the one picked
     ''' in OutputprLis. It shows both unit names in the labels and writes the result to OutputprTxt.
     ''' </summary>
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         ' The labels are set before the numeric check. They show the newly picked units even when
         ' the warning appears and the result box is left as it was.
         InputprLb.Text = InputprLis.SelectedItem
@@ -744,7 +744,7 @@ Partial Public Class Form1
                         Case 15
                             Outp = Inp * 1 / 1
                         Case 16
-                            Outp = Inp * 9.86923266716 / 10 ^ 6
+                            Outp = Inp * 9.86923266716 / 10 ^ 7
                         Case 17
                             Outp = Inp * 1 / 10 ^ 6
                         Case 18

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' value into the target unit, so pairs such as (0, 1) and (1, 0) are reciprocals: 0.0833333333
     ''' and 12.
     ''' </summary>
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         InputsuLb.Text = InputsuLis.SelectedItem
         OutputsuLb.Text = OutputsuLis.SelectedItem
         ' SelectedIndex is -1 when nothing is picked. Then no Case below matches, and Outp keeps

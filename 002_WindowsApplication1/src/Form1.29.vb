@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' Converts the typed value from the unit picked in InputthLis to the unit picked in
     ''' OutputthLis by multiplying it by one fixed factor, then shows the result in OutputthTxt.
     ''' </summary>
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         ' The labels are set before the numeric check, so they show the chosen units even when the
         ' value is then rejected.
         InputthLb.Text = InputthLis.SelectedItem

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' Converts the torque text from the unit at InputtoLis index i to the unit at OutputtoLis
     ''' index j. Both lists must hold eight entries in the order the case numbers assume.
     ''' </summary>
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         InputtoLb.Text = InputtoLis.SelectedItem
         OutputtoLb.Text = OutputtoLis.SelectedItem
         ' SelectedIndex is -1 when nothing is selected. That falls into Case Else, so no new value
@@ -213,7 +213,7 @@ Partial Public Class Form1
     ''' Follows the same flow as the torque handler for four temperature scales. These conversions
     ''' apply offsets as well as scales, so each case is a formula rather than a single factor.
     ''' </summary>
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         InputtmpLb.Text = InputtmpLis.SelectedItem
         OutputtmpLb.Text = OutputtmpLis.SelectedItem
         i = InputtmpLis.SelectedIndex

@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' directly: it is converted to Double at run time using the current culture, and the product
     ''' is then narrowed to Single.
     ''' </summary>
-    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         InputvisaLb.Text = InputvisaLis.SelectedItem
         OutputvisaLb.Text = OutputvisaLis.SelectedItem
         ' SelectedIndex is -1 when a list has no selection. No case then matches, so Outp keeps

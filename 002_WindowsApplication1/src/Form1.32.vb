@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Converts a kinematic viscosity from the unit picked in InputviskLis to the one picked in
     ''' OutputviskLis by looking up one multiplier in a 7 by 7 table.
     ''' </summary>
-    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         ' The unit names are copied to the labels before validation, so they change even when the
         ' input is rejected.
         InputviskLb.Text = InputviskLis.SelectedItem
@@ -165,7 +165,7 @@ Partial Public Class Form1
     ''' This uses the same lookup scheme as the viscosity handler, with ten units. Indexes 0 to 4
     ''' are named in the comments on their rows.
     ''' </summary>
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         InputvolLb.Text = InputvolLis.SelectedItem
         OutputvolLb.Text = OutputvolLis.SelectedItem
         i = InputvolLis.SelectedIndex
