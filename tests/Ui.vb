@@ -26,6 +26,16 @@ Module Ui
         Ctl(Of RadioButton)(form, name).Checked = True
     End Sub
 
+    ''' <summary>Brings up the tab page that holds the control, as a user picks its tab, and returns the page.</summary>
+    Function ShowTabOf(form As Form, name As String) As TabPage
+        Dim page = Ctl(Of Control)(form, name).Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Return CType(page, TabPage)
+    End Function
+
     ''' <summary>Clicks the button and returns the text of every message box the click showed, each closed with OK.</summary>
     Function Click(form As Form, name As String) As List(Of String)
         Dim messages As New List(Of String)

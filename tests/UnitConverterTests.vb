@@ -4,12 +4,7 @@ Public Class UnitConverterTests
 
     ''' <summary>Picks the tab, the two units and the value 2, clicks Convert, and reads the result.</summary>
     Private Shared Function Convert(form As Form1, tab As String, button As String, inputList As String, outputList As String, inputBox As String, value As String, fromUnit As Integer, toUnit As Integer) As List(Of String)
-        Dim page = Ctl(Of Button)(form, button).Parent
-        While Not TypeOf page Is TabPage
-            page = page.Parent
-        End While
-        Assert.Equal(tab, page.Text)
-        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Assert.Equal(tab, ShowTabOf(form, button).Text)
         Ctl(Of ListBox)(form, inputList).SelectedIndex = fromUnit
         Ctl(Of ListBox)(form, outputList).SelectedIndex = toUnit
         Enter(form, inputBox, value)

@@ -11,31 +11,31 @@ Partial Public Class Form1
         Select Case Number
             Case Is = 91
                 If IsNumeric(TxtP.Text) = False Then
-                    MessageBox.Show("P value is not a number", 0)
+                    MessageBox.Show("P value is not a number", "0")
                     TxtP.Text = ""
                     TxtP.Focus()
                 Else
                     P = CSng(TxtP.Text)
                     If IsNumeric(Txtba.Text) = False Then
-                        MessageBox.Show("a value is not a number", 0)
+                        MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
                         a = CSng(Txtba.Text)
                         If IsNumeric(TxtL.Text) = False Then
-                            MessageBox.Show("L value is not a number", 0)
+                            MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
                             L = CSng(TxtL.Text)
                             If IsNumeric(TxtE.Text) = False Then
-                                MessageBox.Show("E value is not a number", 0)
+                                MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
                                 Ec = CSng(TxtE.Text)
                                 If IsNumeric(TxtI.Text) = False Then
-                                    MessageBox.Show("I value is not a number", 0)
+                                    MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
@@ -57,25 +57,25 @@ Partial Public Class Form1
                 End If
             Case Is = 92
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -90,31 +90,31 @@ Partial Public Class Form1
                 End If
             Case Is = 93
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(Txtba.Text) = False Then
-                        MessageBox.Show("a value is not a number", 0)
+                        MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
                         a = CSng(Txtba.Text)
                         If IsNumeric(TxtL.Text) = False Then
-                            MessageBox.Show("L value is not a number", 0)
+                            MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
                             L = CSng(TxtL.Text)
                             If IsNumeric(TxtE.Text) = False Then
-                                MessageBox.Show("E value is not a number", 0)
+                                MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
                                 Ec = CSng(TxtE.Text)
                                 If IsNumeric(TxtI.Text) = False Then
-                                    MessageBox.Show("I value is not a number", 0)
+                                    MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
@@ -131,25 +131,25 @@ Partial Public Class Form1
                 End If
             Case Is = 94
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -163,25 +163,25 @@ Partial Public Class Form1
                 End If
             Case Is = 95
                 If IsNumeric(TxtM.Text) = False Then
-                    MessageBox.Show("M value is not a number", 0)
+                    MessageBox.Show("M value is not a number", "0")
                     TxtM.Text = ""
                     TxtM.Focus()
                 Else
                     M = CSng(TxtM.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -196,25 +196,25 @@ Partial Public Class Form1
                 End If
             Case Is = 96
                 If IsNumeric(TxtP.Text) = False Then
-                    MessageBox.Show("P value is not a number", 0)
+                    MessageBox.Show("P value is not a number", "0")
                     TxtP.Text = ""
                     TxtP.Focus()
                 Else
                     P = CSng(TxtP.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -228,25 +228,25 @@ Partial Public Class Form1
                 End If
             Case Is = 97
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -260,31 +260,31 @@ Partial Public Class Form1
                 End If
             Case Is = 98
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(Txtba.Text) = False Then
-                        MessageBox.Show("a value is not a number", 0)
+                        MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
                         a = CSng(Txtba.Text)
                         If IsNumeric(TxtL.Text) = False Then
-                            MessageBox.Show("L value is not a number", 0)
+                            MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
                             L = CSng(TxtL.Text)
                             If IsNumeric(TxtE.Text) = False Then
-                                MessageBox.Show("E value is not a number", 0)
+                                MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
                                 Ec = CSng(TxtE.Text)
                                 If IsNumeric(TxtI.Text) = False Then
-                                    MessageBox.Show("I value is not a number", 0)
+                                    MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
@@ -301,25 +301,25 @@ Partial Public Class Form1
                 End If
             Case Is = 99
                 If IsNumeric(Txtq.Text) = False Then
-                    MessageBox.Show("q value is not a number", 0)
+                    MessageBox.Show("q value is not a number", "0")
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
                     q = CSng(Txtq.Text)
                     If IsNumeric(TxtL.Text) = False Then
-                        MessageBox.Show("L value is not a number", 0)
+                        MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
                         L = CSng(TxtL.Text)
                         If IsNumeric(TxtE.Text) = False Then
-                            MessageBox.Show("E value is not a number", 0)
+                            MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
                             Ec = CSng(TxtE.Text)
                             If IsNumeric(TxtI.Text) = False Then
-                                MessageBox.Show("I value is not a number", 0)
+                                MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
@@ -454,7 +454,7 @@ Partial Public Class Form1
                 ' y is checked and read before Bucklechk, so a bad y skips Bucklechk and the
                 ' formula entirely.
                 If IsNumeric(Txtby.Text) = False Then
-                    MessageBox.Show("y value is not a number", 0)
+                    MessageBox.Show("y value is not a number", "0")
                     Txtby.Text = ""
                     Txtby.Focus()
                 Else
@@ -488,7 +488,7 @@ Partial Public Class Form1
                 End If
             Case Is = 86
                 If IsNumeric(Txtby.Text) = False Then
-                    MessageBox.Show("y value is not a number", 0)
+                    MessageBox.Show("y value is not a number", "0")
                     Txtby.Text = ""
                     Txtby.Focus()
                 Else
@@ -530,37 +530,37 @@ Partial Public Class Form1
         ' Fields are checked in the order A, E, Sigma, Ti, Tf, L. The first bad one stops the
         ' chain.
         If IsNumeric(TxtAth.Text) = False Then
-            MessageBox.Show("A value is not a number", 0)
+            MessageBox.Show("A value is not a number", "0")
             TxtAth.Text = ""
             TxtAth.Focus()
         Else
             Ath = CSng(TxtAth.Text)
             If IsNumeric(TxtEth.Text) = False Then
-                MessageBox.Show("E value is not a number", 0)
+                MessageBox.Show("E value is not a number", "0")
                 TxtEth.Text = ""
                 TxtEth.Focus()
             Else
                 Ec = CSng(TxtEth.Text)
                 If IsNumeric(TxtSigma.Text) = False Then
-                    MessageBox.Show("Sigma value is not a number", 0)
+                    MessageBox.Show("Sigma value is not a number", "0")
                     TxtSigma.Text = ""
                     TxtSigma.Focus()
                 Else
                     Sigma = CSng(TxtSigma.Text)
                     If IsNumeric(TxtTi.Text) = False Then
-                        MessageBox.Show("Tinitial value is not a number", 0)
+                        MessageBox.Show("Tinitial value is not a number", "0")
                         TxtTi.Text = ""
                         TxtTi.Focus()
                     Else
                         Tin = CSng(TxtTi.Text)
                         If IsNumeric(TxtTf.Text) = False Then
-                            MessageBox.Show("Tfinal value is not a number", 0)
+                            MessageBox.Show("Tfinal value is not a number", "0")
                             TxtTf.Text = ""
                             TxtTf.Focus()
                         Else
                             Tfn = CSng(TxtTf.Text)
                             If IsNumeric(TxtLth.Text) = False Then
-                                MessageBox.Show("L value is not a number", 0)
+                                MessageBox.Show("L value is not a number", "0")
                                 TxtLth.Text = ""
                                 TxtLth.Focus()
                             Else
