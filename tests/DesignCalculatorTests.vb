@@ -8,10 +8,6 @@ Public Class DesignCalculatorTests
         Ctl(Of ListBox)(form, list).SelectedIndex = index
     End Sub
 
-    Private Shared Function Value(form As Form1, name As String) As Double
-        Return CDbl(Text(form, name))
-    End Function
-
     <Fact>
     Sub EveryCaseShowsItsOwnInputsEachBesideItsLabel()
         Dim cases As New Dictionary(Of String, String()) From {

@@ -65,11 +65,11 @@ Public Class PQ2Tests
                 Assert.Equal("9.68", Text(result, "TxtRFP"))
                 ' 100 / (21 * 7.065) = 67.4 % is mirrored to 32.6 and the liquid height lies above the centre.
                 Assert.Equal("32.6", Text(result, "TxtPFSS"))
-                Assert.Equal(1.92, CDbl(Text(result, "TxtH")), 2)
-                Assert.Equal(0.11, CDbl(Text(result, "TxtMVA")), 2)
+                Assert.Equal(1.92, Value(result, "TxtH"), 2)
+                Assert.Equal(0.11, Value(result, "TxtMVA"), 2)
                 ' Without prefill the slow shot stops at runner full, so both velocities are its last one.
-                Assert.Equal(15.06, CDbl(Text(result, "TxtSSVSF")), 1)
-                Assert.Equal(19.09, CDbl(Text(result, "TxtSSVRFP")), 1)
+                Assert.Equal(15.06, Value(result, "TxtSSVSF"), 1)
+                Assert.Equal(19.09, Value(result, "TxtSSVRFP"), 1)
                 Assert.Equal(Text(result, "TxtSSVRFP"), Text(result, "TxtPPR"))
             End Sub)
     End Sub
@@ -84,10 +84,10 @@ Public Class PQ2Tests
                 Assert.Equal("64", Text(result, "TxtSP"))
                 Assert.Equal("72333", Text(result, "TxtGV"))
                 Assert.Equal("20", Text(result, "TxtPP"))
-                Assert.Equal(91.71, CDbl(Text(result, "TxtSFP")), 1)
-                Assert.Equal(178.36, CDbl(Text(result, "TxtRFP")), 1)
-                Assert.Equal(291.23, CDbl(Text(result, "TxtSSVRFP")), 0)
-                Assert.Equal(863.71, CDbl(Text(result, "TxtPPR")), 0)
+                Assert.Equal(91.71, Value(result, "TxtSFP"), 1)
+                Assert.Equal(178.36, Value(result, "TxtRFP"), 1)
+                Assert.Equal(291.23, Value(result, "TxtSSVRFP"), 0)
+                Assert.Equal(863.71, Value(result, "TxtPPR"), 0)
                 Assert.Equal("20", Text(result, "TxtPofPRm"))
             End Sub)
     End Sub
@@ -106,10 +106,10 @@ Public Class PQ2Tests
                 Assert.Equal("13.04", Text(result, "TxtSFP"))
                 Assert.Equal("14.63", Text(result, "TxtRFP"))
                 Assert.Equal("37.91", Text(result, "TxtPFSS"))
-                Assert.Equal(1.62, CDbl(Text(result, "TxtH")), 2)
-                Assert.Equal(27.67, CDbl(Text(result, "TxtSSVSF")), 1)
-                Assert.Equal(29.86, CDbl(Text(result, "TxtSSVRFP")), 1)
-                Assert.Equal(38.43, CDbl(Text(result, "TxtPPR")), 1)
+                Assert.Equal(1.62, Value(result, "TxtH"), 2)
+                Assert.Equal(27.67, Value(result, "TxtSSVSF"), 1)
+                Assert.Equal(29.86, Value(result, "TxtSSVRFP"), 1)
+                Assert.Equal(38.43, Value(result, "TxtPPR"), 1)
                 Assert.Equal("20", Text(result, "LbPPfN"))
             End Sub)
     End Sub
@@ -140,7 +140,7 @@ Public Class PQ2Tests
                 Assert.True(Ctl(Of RadioButton)(renewed, "RbSI").Checked)
                 Assert.Equal("Plunger Diameter (mm)", Text(renewed, "LbPD"))
                 For i As Integer = 0 To SI.Length - 1 Step 2
-                    Assert.Equal(CDbl(SI(i + 1)), CDbl(Text(renewed, SI(i))), 6)
+                    Assert.Equal(CDbl(SI(i + 1)), Value(renewed, SI(i)), 6)
                 Next
             End Sub)
     End Sub

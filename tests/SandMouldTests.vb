@@ -7,10 +7,10 @@ Public Class SandMouldTests
     End Sub
 
     Private Shared Sub AssertResults(form As Form1, maxFill As Double, actualFill As Double, metalFlow As Double, gateVelocity As Double)
-        Assert.Equal(maxFill, CDbl(Text(form, "TxtMFT")), 2)
-        Assert.Equal(actualFill, CDbl(Text(form, "TxtAFT")), 2)
-        Assert.Equal(metalFlow, CDbl(Text(form, "TxtMF")), 2)
-        Assert.Equal(gateVelocity, CDbl(Text(form, "TxtGV")), 2)
+        Assert.Equal(maxFill, Value(form, "TxtMFT"), 2)
+        Assert.Equal(actualFill, Value(form, "TxtAFT"), 2)
+        Assert.Equal(metalFlow, Value(form, "TxtMF"), 2)
+        Assert.Equal(gateVelocity, Value(form, "TxtGV"), 2)
     End Sub
 
     <Fact>

@@ -16,6 +16,10 @@ Module Ui
         Return Ctl(Of Control)(form, name).Text
     End Function
 
+    Function Value(form As Form, name As String) As Double
+        Return CDbl(Text(form, name))
+    End Function
+
     Sub Enter(form As Form, ParamArray nameValuePairs() As String)
         For i As Integer = 0 To nameValuePairs.Length - 1 Step 2
             Ctl(Of Control)(form, nameValuePairs(i)).Text = nameValuePairs(i + 1)

@@ -49,7 +49,7 @@ Public Class UnitConverterTests
         WithForm(Of Form1)(
             Sub(form)
                 Assert.Empty(Convert(form, tab, button, inputList, outputList, inputBox, "2", fromUnit, toUnit))
-                Dim actual = CDbl(Text(form, outputBox))
+                Dim actual = Value(form, outputBox)
                 Assert.InRange(actual, expected - Math.Abs(expected) * 0.000001, expected + Math.Abs(expected) * 0.000001)
                 Dim unitLabels = Ctl(Of Control)(form, button).Parent.Controls.Cast(Of Control)().OfType(Of Label)().Select(Function(l) l.Text).ToList()
                 Assert.Contains(Ctl(Of ListBox)(form, inputList).Items(fromUnit).ToString(), unitLabels)
