@@ -48,7 +48,7 @@ Public Class SandMouldTests
     End Sub
 
     <Fact>
-    Sub ClearEmptiesInputsAndResults()
+    Sub ClearEmptiesInputsAndResultsAndCalculateRunsAgainOnNewValues()
         WithForm(Of Form1)(
             Sub(form)
                 Check(form, "RadioButton3")
@@ -58,9 +58,21 @@ Public Class SandMouldTests
                 Click(form, "Button1")
                 Assert.NotEqual("", Text(form, "TxtGV"))
                 Click(form, "Button2")
-                For Each name In {"TxtCW", "TxtWT", "TxtCH", "TxtGA", "TxtDM", "TxtHRPB", "TxtDRC", "TxtMFT", "TxtAFT", "TxtMF", "TxtGV"}
+                For Each name In {"TxtCW", "TxtWT", "TxtCH", "TxtGA", "TxtDM", "TxtHRPB", "TxtMFT", "TxtAFT", "TxtMF", "TxtGV"}
                     Assert.Equal("", Text(form, name))
                 Next
+                ' The hidden h1 box of Combination gating needs no typing after Clear.
+                EnterInputs(form)
+                Assert.Empty(Click(form, "Button1"))
+                AssertResults(form, 8.88, 3.54, 28.26, 56.53)
+                ' Bottom shows h1, so Clear empties it and Calculate asks for it.
+                Check(form, "RadioButton5")
+                Enter(form, "TxtDRC", "2")
+                Click(form, "Button2")
+                Assert.Equal("", Text(form, "TxtDRC"))
+                EnterInputs(form)
+                Assert.Contains("Distance from Runner to Casting value is not a number", Click(form, "Button1"))
+                Assert.Equal("", Text(form, "TxtMFT"))
             End Sub)
     End Sub
 

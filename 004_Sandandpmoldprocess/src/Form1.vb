@@ -262,7 +262,7 @@ Public Class Form1
         TxtGA.Text = ""
         TxtDM.Text = ""
         TxtHRPB.Text = ""
-        TxtDRC.Text = ""
+        If RadioButton5.Checked Then TxtDRC.Text = "" ' Top and Combination keep the 0 that their button wrote in the hidden box
 
         ' Clear Calculated Parameters
         TxtMFT.Text = ""
