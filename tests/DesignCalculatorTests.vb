@@ -44,6 +44,11 @@ Public Class DesignCalculatorTests
                 ' Ix = a h^3 / 12 = 2 * 27 / 12, Iy = h a^3 / 12 = 3 * 8 / 12
                 Assert.Equal(4.5, Value(form, "TxtIx"), 5)
                 Assert.Equal(2, Value(form, "TxtIy"), 5)
+                ' Hollow circle: PI * (D^4 - d^4) / 64 = PI * (16 - 1) / 64
+                PickCase(form, "ListBox1", 9)
+                Enter(form, "Txtd", "1", "TxtDc", "2")
+                Assert.Empty(Click(form, "Button1"))
+                Assert.Equal(Math.PI * 15 / 64, Value(form, "TxtIx"), 5)
             End Sub)
     End Sub
 
@@ -79,12 +84,12 @@ Public Class DesignCalculatorTests
                 PickCase(form, "ListBox3", 0)
                 Enter(form, "TxtbL", "1", "TxtbE", "200", "TxtbI", "1")
                 Assert.Empty(Click(form, "Button4"))
-                ' PI * 200 * 1 / (2 * 1^2)
-                Assert.Equal(314.159, Value(form, "TxtPcr"), 3)
+                ' PI^2 * 200 * 1 / (2 * 1^2)
+                Assert.Equal(986.960, Value(form, "TxtPcr"), 3)
             End Sub)
     End Sub
 
-    ''' <summary>Cases 85 and 86 take k from the band that y/L falls in: Pcr = PI E I / (k L^2), here PI / k.</summary>
+    ''' <summary>Cases 85 and 86 take k from the band that y/L falls in: Pcr = PI^2 E I / (k L^2), here PI^2 / k.</summary>
     <Theory>
     <InlineData(4, "1.5", 1.9)>
     <InlineData(4, "2.5", 1.7)>
@@ -98,7 +103,7 @@ Public Class DesignCalculatorTests
                 PickCase(form, "ListBox3", index)
                 Enter(form, "TxtbL", "10", "TxtbE", "100", "TxtbI", "1", "Txtby", y)
                 Assert.Empty(Click(form, "Button4"))
-                Assert.Equal(Math.PI / k, Value(form, "TxtPcr"), 4)
+                Assert.Equal(Math.PI ^ 2 / k, Value(form, "TxtPcr"), 4)
             End Sub)
     End Sub
 

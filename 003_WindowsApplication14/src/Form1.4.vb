@@ -260,7 +260,7 @@ Partial Public Class Form1
                         Dc = TxtDc.Text
                     End If
                 End If
-                Ix = (PI * ((Dc ^ 4) + (d ^ 4))) / 64
+                Ix = (PI * ((Dc ^ 4) - (d ^ 4))) / 64
                 Iy = Ix
         End Select
         ' Show Ix and Iy
