@@ -117,15 +117,11 @@ Public Class Form1
                                     MessageBox.Show("Distance from Runner to Casting value is not a number")
                                     TxtDRC.Text = ""
                                     TxtDRC.Focus()
-                                    ' varTTT is set only by Bottom and is never cleared, so once
-                                    ' Bottom has been chosen this second message appears whichever
-                                    ' gating type is selected.
-                                    If varTTT = 1 Then
-                                        TxtDRC.Text = 0
-                                        MessageBox.Show("Distance from Runner to Casting value is 0")
-                                        TxtDRC.Text = ""
-                                        TxtDRC.Focus()
-                                    End If
+                                ElseIf RadioButton5.Checked And CDbl(TxtDRC.Text) = 0 Then
+                                    ' Only Bottom gating takes h1 from the user; Top and Combination write 0 in the hidden box.
+                                    MessageBox.Show("Distance from Runner to Casting value is 0")
+                                    TxtDRC.Text = ""
+                                    TxtDRC.Focus()
                                 Else
                                     varDRC = CSng(TxtDRC.Text) ' Assigning Distance from Runner to Casting to varDRC
 
