@@ -39,10 +39,27 @@ Public Class PQ2Tests
         Enter(input, values)
         Assert.Empty(Click(input, "Button1"))
         Assert.False(input.Visible)
-        Dim result = Application.OpenForms.OfType(Of FrmResult)().Single()
+        Dim result = Application.OpenForms.OfType(Of FrmResult)().Single(Function(f) f.Visible)
         ShowActive(result)
         Return result
     End Function
+
+    ''' <summary>Each box lies inside the window and its group, and no other control covers its middle.</summary>
+    Private Shared Sub AssertEveryBoxInSight(form As Form, parent As Control)
+        For Each box As Control In parent.Controls
+            AssertEveryBoxInSight(form, box)
+            If TypeOf box Is TextBox Then
+                Assert.True(parent.ClientRectangle.Contains(box.Bounds), box.Name)
+                Dim hit As Control = form
+                Dim child As Control = form
+                While child IsNot Nothing
+                    hit = child
+                    child = hit.GetChildAtPoint(hit.PointToClient(box.PointToScreen(New Drawing.Point(box.Width \ 2, box.Height \ 2))))
+                End While
+                Assert.Same(box, hit)
+            End If
+        Next
+    End Sub
 
     <Fact>
     Sub EnglishCalculateShowsEveryResultWithoutPrefill()
@@ -71,6 +88,7 @@ Public Class PQ2Tests
                 Assert.Equal(15.06, Value(result, "TxtSSVSF"), 1)
                 Assert.Equal(19.09, Value(result, "TxtSSVRFP"), 1)
                 Assert.Equal(Text(result, "TxtSSVRFP"), Text(result, "TxtPPR"))
+                AssertEveryBoxInSight(result, result)
             End Sub)
     End Sub
 
@@ -87,7 +105,8 @@ Public Class PQ2Tests
                 Assert.Equal(91.71, Value(result, "TxtSFP"), 1)
                 Assert.Equal(178.36, Value(result, "TxtRFP"), 1)
                 Assert.Equal(291.23, Value(result, "TxtSSVRFP"), 0)
-                Assert.Equal(863.71, Value(result, "TxtPPR"), 0)
+                ' Prefill runs on to 178.36 + 20 % of 1333333 mm^3 / 3846.5 mm^2 = 247.7, inside the 525 mm sleeve.
+                Assert.Equal(383.04, Value(result, "TxtPPR"), 0)
                 Assert.Equal("20", Text(result, "TxtPofPRm"))
             End Sub)
     End Sub
@@ -109,7 +128,7 @@ Public Class PQ2Tests
                 Assert.Equal(1.62, Value(result, "TxtH"), 2)
                 Assert.Equal(27.67, Value(result, "TxtSSVSF"), 1)
                 Assert.Equal(29.86, Value(result, "TxtSSVRFP"), 1)
-                Assert.Equal(38.43, Value(result, "TxtPPR"), 1)
+                Assert.Equal(31.35, Value(result, "TxtPPR"), 1)
                 Assert.Equal("20", Text(result, "LbPPfN"))
             End Sub)
     End Sub
@@ -125,6 +144,9 @@ Public Class PQ2Tests
                 ' 100 in^3 of metal in a sleeve of diameter 1 and length 21 is more than full.
                 Enter(result, "TxtPDm", "1", "TxtPofPRm", "0")
                 Assert.Equal({"Percent of fill of shot sleeve exceeds 99%"}, Click(result, "Button2"))
+                ' The rejected diameter is neither used nor put back.
+                Assert.Equal("", Text(result, "TxtPDm"))
+                Assert.Equal("8000", Text(result, "TxtSP"))
             End Sub)
     End Sub
 
@@ -142,6 +164,11 @@ Public Class PQ2Tests
                 For i As Integer = 0 To SI.Length - 1 Step 2
                     Assert.Equal(CDbl(SI(i + 1)), Value(renewed, SI(i)), 6)
                 Next
+                ' The SI run filled 82 % of the sleeve (mirrored) with prefill; a run at 37.9 % starts from clear flags.
+                Dim again = Calculate(renewed, "RbEn", English.Concat({"TxtPD", "4", "TxtPofP", "20"}).ToArray())
+                Assert.Equal(1.62, Value(again, "TxtH"), 2)
+                Assert.Equal(27.67, Value(again, "TxtSSVSF"), 1)
+                Assert.Equal(29.86, Value(again, "TxtSSVRFP"), 1)
             End Sub)
     End Sub
 

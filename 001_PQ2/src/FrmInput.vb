@@ -389,7 +389,7 @@ Public Class FrmInput
             vardt = 0.01
             varTimeStr = 0
             ' With no prefill the slow shot is stepped until the stroke reaches varRFP. Otherwise
-            ' it runs further by the part volume plus the prefill percentage, over plunger area.
+            ' it runs further by the prefill percentage of the part volume, over plunger area.
             If varPofP = 0 Then
                 While varStroke < varRFP
                     ' Explicit time step of 0.01. Acceleration is recomputed each step from the
@@ -412,9 +412,9 @@ Public Class FrmInput
                     varSlowatpr = varSlowVel
                 End While
             Else
-                ' E.g. weight 10 and density 0.1 give volume 100, 20 % prefill gives 120, and over
-                ' area 12.56 this adds about 9.55 to varRFP.
-                varStrWprf = varRFP + varWPO / varDM * (1 + varPofP / 100) / (3.14 * (varPD ^ 2) / 4)
+                ' E.g. weight 10 and density 0.1 give volume 100, 20 % prefill gives 20, and over
+                ' area 12.56 this adds about 1.59 to varRFP.
+                varStrWprf = varRFP + varWPO / varDM * (varPofP / 100) / (3.14 * (varPD ^ 2) / 4)
                 While varStroke < varStrWprf
                     varPacc = (varZ * (varC + 0.5 * varSlowVel) * (varC + 1.5 * varSlowVel)) / ((1 / varG * (varC + 0.5 * varSlowVel) * (varC + 1.5 * varSlowVel)) + (varTPS + varBL - varStroke) * varZ)
                     varTimeStr = varTimeStr + vardt

@@ -139,7 +139,7 @@ Partial Class FrmResult
         Me.GroupBox1.Controls.Add(Me.TxtPofPRm)
         Me.GroupBox1.Location = New System.Drawing.Point(0, 112)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(384, 304)
+        Me.GroupBox1.Size = New System.Drawing.Size(384, 332)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Cold-Chamber"
@@ -203,7 +203,7 @@ Partial Class FrmResult
         '
         'LbFSV
         '
-        Me.LbFSV.Location = New System.Drawing.Point(8, 72)
+        Me.LbFSV.Location = New System.Drawing.Point(8, 88)
         Me.LbFSV.Name = "LbFSV"
         Me.LbFSV.Size = New System.Drawing.Size(272, 24)
         Me.LbFSV.TabIndex = 11
@@ -213,7 +213,7 @@ Partial Class FrmResult
         '
         Me.TxtFSV.BackColor = System.Drawing.Color.Lavender
         Me.TxtFSV.Enabled = False
-        Me.TxtFSV.Location = New System.Drawing.Point(296, 72)
+        Me.TxtFSV.Location = New System.Drawing.Point(296, 88)
         Me.TxtFSV.Name = "TxtFSV"
         Me.TxtFSV.Size = New System.Drawing.Size(64, 20)
         Me.TxtFSV.TabIndex = 10
@@ -221,7 +221,7 @@ Partial Class FrmResult
         '
         'LbMF
         '
-        Me.LbMF.Location = New System.Drawing.Point(8, 96)
+        Me.LbMF.Location = New System.Drawing.Point(8, 112)
         Me.LbMF.Name = "LbMF"
         Me.LbMF.Size = New System.Drawing.Size(272, 24)
         Me.LbMF.TabIndex = 13
@@ -231,7 +231,7 @@ Partial Class FrmResult
         '
         Me.TxtMF.BackColor = System.Drawing.Color.Lavender
         Me.TxtMF.Enabled = False
-        Me.TxtMF.Location = New System.Drawing.Point(296, 96)
+        Me.TxtMF.Location = New System.Drawing.Point(296, 112)
         Me.TxtMF.Name = "TxtMF"
         Me.TxtMF.Size = New System.Drawing.Size(64, 20)
         Me.TxtMF.TabIndex = 12
@@ -239,7 +239,7 @@ Partial Class FrmResult
         '
         'LbMVA
         '
-        Me.LbMVA.Location = New System.Drawing.Point(8, 120)
+        Me.LbMVA.Location = New System.Drawing.Point(8, 136)
         Me.LbMVA.Name = "LbMVA"
         Me.LbMVA.Size = New System.Drawing.Size(272, 24)
         Me.LbMVA.TabIndex = 15
@@ -249,7 +249,7 @@ Partial Class FrmResult
         '
         Me.TxtMVA.BackColor = System.Drawing.Color.Lavender
         Me.TxtMVA.Enabled = False
-        Me.TxtMVA.Location = New System.Drawing.Point(296, 120)
+        Me.TxtMVA.Location = New System.Drawing.Point(296, 136)
         Me.TxtMVA.Name = "TxtMVA"
         Me.TxtMVA.Size = New System.Drawing.Size(64, 20)
         Me.TxtMVA.TabIndex = 14
@@ -257,7 +257,7 @@ Partial Class FrmResult
         '
         'LbRFP
         '
-        Me.LbRFP.Location = New System.Drawing.Point(8, 144)
+        Me.LbRFP.Location = New System.Drawing.Point(8, 160)
         Me.LbRFP.Name = "LbRFP"
         Me.LbRFP.Size = New System.Drawing.Size(272, 24)
         Me.LbRFP.TabIndex = 17
@@ -267,7 +267,7 @@ Partial Class FrmResult
         '
         Me.TxtRFP.BackColor = System.Drawing.Color.Lavender
         Me.TxtRFP.Enabled = False
-        Me.TxtRFP.Location = New System.Drawing.Point(296, 144)
+        Me.TxtRFP.Location = New System.Drawing.Point(296, 160)
         Me.TxtRFP.Name = "TxtRFP"
         Me.TxtRFP.Size = New System.Drawing.Size(64, 20)
         Me.TxtRFP.TabIndex = 16
@@ -275,7 +275,7 @@ Partial Class FrmResult
         '
         'lbSFP
         '
-        Me.lbSFP.Location = New System.Drawing.Point(8, 168)
+        Me.lbSFP.Location = New System.Drawing.Point(8, 184)
         Me.lbSFP.Name = "lbSFP"
         Me.lbSFP.Size = New System.Drawing.Size(272, 24)
         Me.lbSFP.TabIndex = 19
@@ -285,7 +285,7 @@ Partial Class FrmResult
         '
         Me.TxtSFP.BackColor = System.Drawing.Color.Lavender
         Me.TxtSFP.Enabled = False
-        Me.TxtSFP.Location = New System.Drawing.Point(296, 168)
+        Me.TxtSFP.Location = New System.Drawing.Point(296, 184)
         Me.TxtSFP.Name = "TxtSFP"
         Me.TxtSFP.Size = New System.Drawing.Size(64, 20)
         Me.TxtSFP.TabIndex = 18
@@ -293,7 +293,7 @@ Partial Class FrmResult
         '
         'LbSlowatpr
         '
-        Me.LbSlowatpr.Location = New System.Drawing.Point(8, 216)
+        Me.LbSlowatpr.Location = New System.Drawing.Point(8, 232)
         Me.LbSlowatpr.Name = "LbSlowatpr"
         Me.LbSlowatpr.Size = New System.Drawing.Size(280, 16)
         Me.LbSlowatpr.TabIndex = 23
@@ -303,7 +303,7 @@ Partial Class FrmResult
         '
         Me.TxtPPR.BackColor = System.Drawing.Color.Lavender
         Me.TxtPPR.Enabled = False
-        Me.TxtPPR.Location = New System.Drawing.Point(296, 216)
+        Me.TxtPPR.Location = New System.Drawing.Point(296, 232)
         Me.TxtPPR.Name = "TxtPPR"
         Me.TxtPPR.Size = New System.Drawing.Size(64, 20)
         Me.TxtPPR.TabIndex = 22
@@ -311,7 +311,7 @@ Partial Class FrmResult
         '
         'LbPPfN
         '
-        Me.LbPPfN.Location = New System.Drawing.Point(8, 192)
+        Me.LbPPfN.Location = New System.Drawing.Point(8, 208)
         Me.LbPPfN.Name = "LbPPfN"
         Me.LbPPfN.Size = New System.Drawing.Size(280, 24)
         Me.LbPPfN.TabIndex = 21
@@ -321,7 +321,7 @@ Partial Class FrmResult
         '
         Me.TxtPFSS.BackColor = System.Drawing.Color.Lavender
         Me.TxtPFSS.Enabled = False
-        Me.TxtPFSS.Location = New System.Drawing.Point(296, 192)
+        Me.TxtPFSS.Location = New System.Drawing.Point(296, 208)
         Me.TxtPFSS.Name = "TxtPFSS"
         Me.TxtPFSS.Size = New System.Drawing.Size(64, 20)
         Me.TxtPFSS.TabIndex = 20
@@ -329,7 +329,7 @@ Partial Class FrmResult
         '
         'LbH
         '
-        Me.LbH.Location = New System.Drawing.Point(8, 240)
+        Me.LbH.Location = New System.Drawing.Point(8, 256)
         Me.LbH.Name = "LbH"
         Me.LbH.Size = New System.Drawing.Size(304, 24)
         Me.LbH.TabIndex = 25
@@ -339,7 +339,7 @@ Partial Class FrmResult
         '
         Me.TxtH.BackColor = System.Drawing.Color.Lavender
         Me.TxtH.Enabled = False
-        Me.TxtH.Location = New System.Drawing.Point(296, 240)
+        Me.TxtH.Location = New System.Drawing.Point(296, 256)
         Me.TxtH.Name = "TxtH"
         Me.TxtH.Size = New System.Drawing.Size(64, 20)
         Me.TxtH.TabIndex = 24
@@ -347,7 +347,7 @@ Partial Class FrmResult
         '
         'LbPDR
         '
-        Me.LbPDR.Location = New System.Drawing.Point(8, 264)
+        Me.LbPDR.Location = New System.Drawing.Point(8, 280)
         Me.LbPDR.Name = "LbPDR"
         Me.LbPDR.Size = New System.Drawing.Size(144, 16)
         Me.LbPDR.TabIndex = 27
@@ -356,7 +356,7 @@ Partial Class FrmResult
         'TxtPDm
         '
         Me.TxtPDm.BackColor = System.Drawing.Color.Lavender
-        Me.TxtPDm.Location = New System.Drawing.Point(296, 264)
+        Me.TxtPDm.Location = New System.Drawing.Point(296, 280)
         Me.TxtPDm.Name = "TxtPDm"
         Me.TxtPDm.Size = New System.Drawing.Size(64, 20)
         Me.TxtPDm.TabIndex = 26
@@ -364,7 +364,7 @@ Partial Class FrmResult
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(8, 280)
+        Me.Label15.Location = New System.Drawing.Point(8, 312)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(88, 18)
         Me.Label15.TabIndex = 29
@@ -373,7 +373,7 @@ Partial Class FrmResult
         'TxtPofPRm
         '
         Me.TxtPofPRm.BackColor = System.Drawing.Color.Lavender
-        Me.TxtPofPRm.Location = New System.Drawing.Point(296, 272)
+        Me.TxtPofPRm.Location = New System.Drawing.Point(296, 304)
         Me.TxtPofPRm.Name = "TxtPofPRm"
         Me.TxtPofPRm.Size = New System.Drawing.Size(64, 20)
         Me.TxtPofPRm.TabIndex = 28
@@ -391,7 +391,7 @@ Partial Class FrmResult
         Me.GroupBox2.Controls.Add(Me.TxtSSVRFP)
         Me.GroupBox2.Location = New System.Drawing.Point(384, 112)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(344, 80)
+        Me.GroupBox2.Size = New System.Drawing.Size(344, 104)
         Me.GroupBox2.TabIndex = 1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Sprue Parameters"
@@ -501,7 +501,7 @@ Partial Class FrmResult
         '
         Me.TxtFT.BackColor = System.Drawing.Color.Lavender
         Me.TxtFT.Enabled = False
-        Me.TxtFT.Location = New System.Drawing.Point(768, 416)
+        Me.TxtFT.Location = New System.Drawing.Point(472, 416)
         Me.TxtFT.Name = "TxtFT"
         Me.TxtFT.Size = New System.Drawing.Size(64, 20)
         Me.TxtFT.TabIndex = 24
@@ -518,9 +518,9 @@ Partial Class FrmResult
         'PictureBox1
         '
         Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
-        Me.PictureBox1.Location = New System.Drawing.Point(568, 64)
+        Me.PictureBox1.Location = New System.Drawing.Point(568, 0)
         Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(168, 136)
+        Me.PictureBox1.Size = New System.Drawing.Size(168, 112)
         Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me.PictureBox1.TabIndex = 49
         Me.PictureBox1.TabStop = False

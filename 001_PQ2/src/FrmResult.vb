@@ -121,6 +121,7 @@ Public Class FrmResult
             MessageBox.Show("Percent of fill of shot sleeve exceeds 99%")
             TxtPDm.Text = ""
             TxtPDm.Focus()
+            Exit Sub
         End If
 
         If Not IsNumeric(TxtPofPRm.Text) Then
@@ -269,9 +270,9 @@ Public Class FrmResult
                 varSlowatpr = varSlowVel
             End While
         Else
-            ' With 10 in^3 of metal, 50 percent and varPD 2, the end lies about 4.78 beyond
+            ' With 10 in^3 of metal, 50 percent and varPD 2, the end lies about 1.59 beyond
             ' varRFP.
-            varStrWprf = varRFP + varWPO / varDM * (1 + varPofP / 100) / (3.14 * (varPD ^ 2) / 4)
+            varStrWprf = varRFP + varWPO / varDM * (varPofP / 100) / (3.14 * (varPD ^ 2) / 4)
             While varStroke < varStrWprf
                 varPacc = varZ * (varC + (0.5 * varSlowVel)) * (varC + (1.5 * varSlowVel)) / (1 / varG * (varC + (0.5 * varSlowVel)) * (varC + (1.5 * varSlowVel)) + (varTPS + varBL - varStroke) * varZ)
                 varTimeStr = varTimeStr + vardt
