@@ -14,7 +14,7 @@ Public Class UnitConverterTests
     ''' <summary>One row per tab: the expected value is 2 times the factor (Temperature: the formula) that the tab's handler holds for that pair.</summary>
     <Theory>
     <InlineData("Acceleration", "ConvertBtn", "InputLis", "OutputLis", "InputTxt", "OutputTxt", 0, 9, 2 * 0.0000235185185)>
-    <InlineData("Angle", "Button1", "InputAng", "OutputAng", "AnginTxt", "AngoutTxt", 0, 4, 2 * 63.662233653)>
+    <InlineData("Angle", "Button1", "InputAng", "OutputAng", "AnginTxt", "AngoutTxt", 0, 4, 2 * 63.6619772368)>
     <InlineData("Area", "Button2", "InputArealis", "OutputArealis", "AreainTxt", "AreaoutTxt", 0, 9, 2 * 0.00000083612736)>
     <InlineData("Density", "Button3", "DensinLis", "DensoutLis", "InputdenTxt", "OutputdenTxt", 0, 7, 2 * 0.0310809502)>
     <InlineData("Energy and work", "Button4", "InputenLis", "OutputenLis", "InputenTxt", "OutputenTxt", 7, 5, 2 * 860.420650096)>
@@ -54,6 +54,25 @@ Public Class UnitConverterTests
                 Dim unitLabels = Ctl(Of Control)(form, button).Parent.Controls.Cast(Of Control)().OfType(Of Label)().Select(Function(l) l.Text).ToList()
                 Assert.Contains(Ctl(Of ListBox)(form, inputList).Items(fromUnit).ToString(), unitLabels)
                 Assert.Contains(Ctl(Of ListBox)(form, outputList).Items(toUnit).ToString(), unitLabels)
+                ' With no unit chosen in a list nothing is converted, and the last result does not stay.
+                Ctl(Of ListBox)(form, inputList).SelectedIndex = -1
+                Assert.Empty(Click(form, button))
+                Assert.Equal("", Text(form, outputBox))
+            End Sub)
+    End Sub
+
+    ''' <summary>Degrees, minutes, seconds and grads convert exactly: 90 deg is 100 grad, 100 grad is 90 deg or 5400 min.</summary>
+    <Theory>
+    <InlineData(1, 4, "90", "100")>
+    <InlineData(4, 1, "100", "90")>
+    <InlineData(4, 2, "100", "5400")>
+    <InlineData(2, 4, "5400", "100")>
+    <InlineData(3, 4, "324000", "100")>
+    Sub AngleGradsConvertExactly(fromUnit As Integer, toUnit As Integer, value As String, expected As String)
+        WithForm(Of Form1)(
+            Sub(form)
+                Assert.Empty(Convert(form, "Angle", "Button1", "InputAng", "OutputAng", "AnginTxt", value, fromUnit, toUnit))
+                Assert.Equal(expected, Text(form, "AngoutTxt"))
             End Sub)
     End Sub
 

@@ -120,11 +120,14 @@ Partial Public Class Form1
         ' input is rejected.
         Accinlb.Text = InputLis.SelectedItem
         Accoutlb.Text = OutputLis.SelectedItem
-        ' SelectedIndex is -1 when nothing is selected. An index outside 0 to 9 matches no case,
-        ' so Outp keeps the value from the previous conversion on either tab, and that value is
-        ' written out.
+        ' SelectedIndex is -1 when nothing is selected; the result box is then emptied and
+        ' nothing is converted.
         i = InputLis.SelectedIndex
         j = OutputLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputTxt.Text
 
         ' The check has to run before any arithmetic, because multiplying a non-numeric string
@@ -412,6 +415,10 @@ Partial Public Class Form1
         ' carry over.
         i = InputAng.SelectedIndex
         j = OutputAng.SelectedIndex
+        If i = -1 Or j = -1 Then
+            AngoutTxt.Text = ""
+            Exit Sub
+        End If
         ' The angle text box is read into the same Inp field that the acceleration converter uses.
         Inp = AnginTxt.Text
 
@@ -423,8 +430,7 @@ Partial Public Class Form1
         Else
 
             ' The angle table uses the same layout as the acceleration table, with 5 rows and 5
-            ' columns indexed 0 to 4. Any other index leaves Outp at the value from the previous
-            ' conversion.
+            ' columns indexed 0 to 4.
             Select Case i
                 Case 0
                     Select Case j
@@ -441,7 +447,7 @@ Partial Public Class Form1
                         Case 3
                             Outp = Inp * 206264.806247096
                         Case 4
-                            Outp = Inp * 63.662233653
+                            Outp = Inp * 63.6619772368
                     End Select
 
                 Case 1
@@ -455,7 +461,7 @@ Partial Public Class Form1
                         Case 3
                             Outp = Inp * 3600
                         Case 4
-                            Outp = Inp * 1.111115586
+                            Outp = Inp * 1.1111111111
                     End Select
                 Case 2
                     Select Case j
@@ -468,7 +474,7 @@ Partial Public Class Form1
                         Case 3
                             Outp = Inp * 60
                         Case 4
-                            Outp = Inp * 0.0185185931
+                            Outp = Inp * 0.0185185185
                     End Select
                 Case 3
                     Select Case j
@@ -481,20 +487,20 @@ Partial Public Class Form1
                         Case 3
                             Outp = Inp * 1
                         Case 4
-                            Outp = Inp * 0.000308643218
+                            Outp = Inp * 0.000308641975
                     End Select
                 Case 4
                     Select Case j
                         Case 0
-                            ' This pairs with 63.662233653 in row 0, column 4: 0.0157079 ×
-                            ' 63.662233653 ≈ 1.
-                            Outp = Inp * 0.0157079
+                            ' This pairs with 63.6619772368 in row 0, column 4: 0.0157079633 ×
+                            ' 63.6619772368 ≈ 1.
+                            Outp = Inp * 0.0157079633
                         Case 1
-                            ' This pairs with 1.111115586 in row 1, column 4: 0.899996375 ×
-                            ' 1.111115586 ≈ 1.
-                            Outp = Inp * 0.899996375
+                            ' This pairs with 1.1111111111 in row 1, column 4: 0.9 ×
+                            ' 1.1111111111 ≈ 1.
+                            Outp = Inp * 0.9
                         Case 2
-                            Outp = Inp * 53.999782501
+                            Outp = Inp * 54
                         Case 3
                             Outp = Inp * 3240
                         Case 4

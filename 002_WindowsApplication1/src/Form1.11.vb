@@ -28,10 +28,14 @@ Partial Public Class Form1
         ' rejected.
         AreainLb.Text = InputArealis.SelectedItem
         AreaoutLb.Text = OutputArealis.SelectedItem
-        ' SelectedIndex is -1 when no item is picked. No Case then matches, Outp is left
-        ' unchanged, and the output box repeats the previous result (0 before any conversion).
+        ' SelectedIndex is -1 when no item is picked; the output box is then emptied and nothing
+        ' is converted.
         i = InputArealis.SelectedIndex
         j = OutputArealis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            AreaoutTxt.Text = ""
+            Exit Sub
+        End If
         Inp = AreainTxt.Text
         ' The implicit String to Double conversions below throw InvalidCastException on text such
         ' as "abc", so this check must come before them.
@@ -312,9 +316,13 @@ Partial Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         InputdenLb.Text = DensinLis.SelectedItem
         OutputdenLib.Text = DensoutLis.SelectedItem
-        ' As with the area lists, -1 here matches no Case and the previous Outp is shown again.
+        ' As with the area lists, -1 here empties the output box.
         i = DensinLis.SelectedIndex
         j = DensoutLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputdenTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputdenTxt.Text
         If (Not IsNumeric(Inp)) Then
             MessageBox.Show("Input value is not a number")

@@ -10,10 +10,14 @@ Partial Public Class Form1
         ' The labels echo the chosen unit names next to the input and output values.
         InputenLb.Text = InputenLis.SelectedItem
         OutputenLb.Text = OutputenLis.SelectedItem
-        ' SelectedIndex is -1 when nothing is selected. Then no Case matches, Outp is not
-        ' assigned, and the text box shows the previous result, or 0 before any conversion.
+        ' SelectedIndex is -1 when nothing is selected; the text box is then emptied and nothing
+        ' is converted.
         i = InputenLis.SelectedIndex
         j = OutputenLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputenTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputenTxt.Text
 
         ' Without this check, the implicit String to Double conversion in the multiplications

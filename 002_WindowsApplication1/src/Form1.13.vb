@@ -18,6 +18,10 @@ Partial Public Class Form1
         OutputvlLb.Text = OutputvlLis.SelectedItem
         i = InputvlLis.SelectedIndex
         j = OutputvlLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputvlTxt.Text = ""
+            Exit Sub
+        End If
         ' The labels and indices are updated before the number check, so the labels follow the
         ' lists even when the input is rejected.
         Inp = InputvlTxt.Text

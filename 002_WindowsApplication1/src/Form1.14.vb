@@ -10,10 +10,14 @@ Partial Public Class Form1
 
         InputvaLb.Text = InputvaLis.SelectedItem
         OutputvaLb.Text = OutputvaLis.SelectedItem
-        ' With nothing selected, SelectedIndex is -1 and no Case matches. The Outp left by the
-        ' previous conversion, from either converter, is then shown.
+        ' With nothing selected, SelectedIndex is -1; the output box is then emptied and nothing
+        ' is converted.
         i = InputvaLis.SelectedIndex
         j = OutputvaLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputvaTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputvaTxt.Text
         ' This check runs before any CSng or CDbl, so those conversions only see text that
         ' IsNumeric accepted.
@@ -147,10 +151,13 @@ Partial Public Class Form1
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         InputentmLb.Text = InputentmLis.SelectedItem
         OutputentmLb.Text = OutputentmLis.SelectedItem
-        ' As in the angular converter, an empty selection gives -1, matches no Case and leaves the
-        ' previous Outp in place.
+        ' As in the angular converter, an empty selection gives -1 and empties the output box.
         i = InputentmLis.SelectedIndex
         j = OutputentmLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputentmTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputentmTxt.Text
         If IsNumeric(Inp) = False Then
             MessageBox.Show("Input value is not a number")

@@ -16,10 +16,14 @@ Partial Public Class Form1
         OutputentvLb.Text = OutputentvLis.SelectedItem()
         Dim i As Integer
         Dim j As Integer
-        ' SelectedIndex is -1 when nothing is selected. No Case below matches -1 or any index
-        ' above 14, so in that case Outp keeps its default of 0 and the result box shows 0.
+        ' SelectedIndex is -1 when nothing is selected; the result box is then emptied. No Case
+        ' below matches an index above 14, so then Outp keeps its default of 0 and the box shows 0.
         i = InputentvLis.SelectedIndex()
         j = OutputentvLis.SelectedIndex()
+        If i = -1 Or j = -1 Then
+            OutputentvTxt.Text = ""
+            Exit Sub
+        End If
         ' Inp stays a String, and every multiplication below converts it to Double implicitly.
         ' This relies on Option Strict being off.
         Dim Inp As String

@@ -10,6 +10,10 @@ Partial Public Class Form1
         OutputentrLb.Text = OutputentrLis.SelectedItem
         i = InputentrLis.SelectedIndex()
         j = OutputentrLis.SelectedIndex()
+        If i = -1 Or j = -1 Then
+            OutputentrTxt.Text = ""
+            Exit Sub
+        End If
 
         Inp = InputentrTxt.Text()
 
@@ -22,8 +26,7 @@ Partial Public Class Form1
 
 
         ' Row i is the source list index and column j the target index, so both must follow the
-        ' item order of the two lists, and a new unit needs a Case in every row. With no selection
-        ' the index is -1, nothing matches, and Outp keeps the previous result.
+        ' item order of the two lists, and a new unit needs a Case in every row.
         Select Case i
 
             Case 0

@@ -16,10 +16,14 @@ Partial Public Class Form1
         ' digits beyond that have no effect on what is displayed. Inp stays a String and is turned
         ' into a number by the implicit conversion in each multiplication.
         Dim Inp As String, Outp As Single, i As Integer, j As Integer
-        ' SelectedIndex is -1 when a list has nothing selected. That index matches no Case, so
-        ' Outp keeps its default of 0, and 0 is shown with no message.
+        ' SelectedIndex is -1 when a list has nothing selected; the result box is then emptied
+        ' and nothing is converted.
         i = InputflLis.SelectedIndex
         j = OutputflLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputflTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputflTxt.Text
         ' This test has to come before the Select. Multiplying a non-numeric String forces a
         ' conversion that throws an InvalidCastException. An empty box fails this test too and is
@@ -32,320 +36,320 @@ Partial Public Class Form1
         Else
             ' The outer Select picks the source unit by its list position and the inner Select
             ' picks the target unit. Outp is the typed value times the factor stored for that
-            ' pair. Positions are 0 cfm, 1 cfs, 2 cfh, 3 m3/m, 4 m3/s, 5 m3/h, 6 ml/m, 7 ml/s, 8
-            ' ml/h, 9 gpm, 10 gps, 11 gph, 12 imp gpm, 13 imp gps and 14 imp gph. Adding a unit
+            ' pair. Positions are 0 cfh, 1 cfm, 2 cfs, 3 m3/h, 4 m3/m, 5 m3/s, 6 l/h, 7 l/m, 8
+            ' l/s, 9 gph, 10 gpm, 11 gps, 12 imp gph, 13 imp gpm and 14 imp gps. Adding a unit
             ' means a new Case here, a new Case in every inner Select, and a new item at the same
             ' position in both lists.
             Select Case i
-                Case 0 'cfm
+                Case 0 'cfh
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             ' Same unit on both sides, so the value passes through unchanged apart
                             ' from the conversion to Single. The other rows use a factor of 1 to
                             ' the same effect.
                             Outp = Inp
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 0.0166666667
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.000277777778
-                        Case 3 ' m3/m
-                            ' Example: 10 cfm times 0.0283168466 gives 0.283168466 m3/m. After
+                        Case 3 ' m3/h
+                            ' Example: 10 cfh times 0.0283168466 gives 0.283168466 m3/h. After
                             ' rounding to Single it shows as about 0.2831685.
                             Outp = Inp * 0.0283168466
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.000471947443
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.00000786579072
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 28.316846592
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 0.471947443
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 0.00786579072
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             ' 7.480519481 is the number of US gallons in one cubic foot. The
                             ' factor at Case 12 below is the same volume expressed in imperial
                             ' gallons.
                             Outp = Inp * 7.480519481
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 0.124675325
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.00207792208
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 6.228838441
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 0.103813974
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.0017302329
                     End Select
-                Case 1 'cfs
+                Case 1 'cfm
                     Select Case j
-                        Case 0 'cfm
-                            ' A per-second rate becomes a per-minute rate of the same volume when
-                            ' multiplied by 60. For example, 2 cfs gives 120 cfm.
+                        Case 0 'cfh
+                            ' A per-minute rate becomes a per-hour rate of the same volume when
+                            ' multiplied by 60. For example, 2 cfm gives 120 cfh.
                             Outp = Inp * 60
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 1
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.0166666667
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 1.699010796
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.0283168466
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.000471947443
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 1699.01079552
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 28.316846592
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 0.471947443
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 448.831168831
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 7.480519481
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.124675325
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 373.730306435
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 6.228838441
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.103813974
                     End Select
-                Case 2 'cfh
+                Case 2 'cfs
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 3600
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 60
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 1
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 101.940647731
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 1.699010796
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.0283168466
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 101940.6477312
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 1699.01079552
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 28.316846592
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 26929.87012987
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 448.831168831
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 7.480519481
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 22423.818386104
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 373.730306435
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 6.228838441
                     End Select
-                Case 3 'm3/m
+                Case 3 'm3/h
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 35.314666721
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 0.588577779
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.00980962964
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 1
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.0166666667
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.000277777778
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 1000
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 16.666666667
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 0.277777778
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 264.172052358
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 4.402867539
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.0733811257
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 219.969353591
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 3.666155893
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.0611025982
                     End Select
-                Case 4 'm3/s
+                Case 4 'm3/m
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 2118.880003289
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 35.314666721
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.588577779
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 60
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 1
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.0166666667
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 60000
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 1000
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 16.666666667
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 15850.323141489
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 264.172052358
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 4.402867539
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 13198.161215474
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 219.969353591
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 3.666155893
                     End Select
-                Case 5 'm3/h
+                Case 5 'm3/s
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 127132.800197359
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 2118.880003289
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 35.314666721
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 3600
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 60
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 1
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 3600000
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 60000
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 1000
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 951019.388489334
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 15850.323141489
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 264.172052358
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 791889.672928438
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 13198.161215474
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 219.969353591
                     End Select
-                Case 6 'ml/m
+                Case 6 'l/h
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 0.0353146667
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 0.000588577779
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.00000980962964486
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 0.001
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.0000166666667
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.000000277777777778
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 1
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 0.0166666667
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 0.000277777778
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 0.264172052
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 0.00440286754
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.0000733811257
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 0.219969354
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 0.00366615589
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.0000611025982
                     End Select
-                Case 7 'ml/s
+                Case 7 'l/m
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 2.118880003
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 0.0353146667
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.000588577779
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 0.06
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.001
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.0000166666667
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 60
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 1
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 0.0166666667
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 15.850323141
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 0.264172052
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.00440286754
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 13.198161215
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 0.219969354
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.00366615589
                     End Select
-                Case 8 'ml/h
+                Case 8 'l/s
                     Select Case j
-                        Case 0 'cfm
+                        Case 0 'cfh
                             Outp = Inp * 127.132800197
-                        Case 1 ' cfs
+                        Case 1 ' cfm
                             Outp = Inp * 2.118880003
-                        Case 2 'cfh
+                        Case 2 'cfs
                             Outp = Inp * 0.0353146667
-                        Case 3 ' m3/m
+                        Case 3 ' m3/h
                             Outp = Inp * 3.6
-                        Case 4 ' m3/s
+                        Case 4 ' m3/m
                             Outp = Inp * 0.06
-                        Case 5 ' m3/h
+                        Case 5 ' m3/s
                             Outp = Inp * 0.001
-                        Case 6 ' ml/m
+                        Case 6 ' l/h
                             Outp = Inp * 3600
-                        Case 7 ' ml/s
+                        Case 7 ' l/m
                             Outp = Inp * 60
-                        Case 8 ' ml/h
+                        Case 8 ' l/s
                             Outp = Inp * 1
-                        Case 9 ' gpm
+                        Case 9 ' gph
                             Outp = Inp * 951.019388489
-                        Case 10 ' gps
+                        Case 10 ' gpm
                             Outp = Inp * 15.850323141
-                        Case 11 ' gph
+                        Case 11 ' gps
                             Outp = Inp * 0.264172052
-                        Case 12 ' imp gpm
+                        Case 12 ' imp gph
                             Outp = Inp * 791.889672928
-                        Case 13 ' imp gps
+                        Case 13 ' imp gpm
                             Outp = Inp * 13.198161215
-                        Case 14 ' imp gph
+                        Case 14 ' imp gps
                             Outp = Inp * 0.219969354
                     End Select
                 ' Rows 9 to 14 carry no unit comments. Their positions follow the same order as
-                ' the commented rows above, 9 gpm through 14 imp gph, and their inner Case numbers
+                ' the commented rows above, 9 gph through 14 imp gps, and their inner Case numbers
                 ' use that order as well.
                 Case 9
                     Select Case j

@@ -11,10 +11,14 @@ Partial Public Class Form1
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         InputmfLb.Text = InputmfLis.SelectedItem
         OutputmfLb.Text = OutputmfLis.SelectedItem
-        ' If nothing is selected, SelectedIndex is -1. No case then matches, and Outp keeps the
-        ' value from the last conversion on any of the three converters.
+        ' If nothing is selected, SelectedIndex is -1; the result box is then emptied and nothing
+        ' is converted. The same holds for the other two converters here.
         i = InputmfLis.SelectedIndex
         j = OutputmfLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputmfTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputmfTxt.Text
         ' This check guards the implicit String-to-number conversion below. Without it, text such
         ' as "abc" would throw at the multiplication. An empty box also fails IsNumeric, so it
@@ -226,6 +230,10 @@ Partial Public Class Form1
         OutputfoLb.Text = OutputfoLis.SelectedItem
         i = InputfoLis.SelectedIndex
         j = OutputfoLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputfoTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputfoTxt.Text
         If IsNumeric(Inp) = False Then
             MsgBox("Input value is not a number", vbOKOnly)
@@ -234,8 +242,6 @@ Partial Public Class Form1
                 Case 0
                     Select Case j
                         Case 0
-                            ' With no selection in either list, Outp again keeps the previous
-                            ' value from any of the three converters.
                             Outp = Inp
                         Case 1
                             Outp = (Inp * 0.00000444822162)
@@ -383,6 +389,10 @@ Partial Public Class Form1
         OutputfrLb.Text = OutputfrLis.SelectedItem
         i = InputfrLis.SelectedIndex
         j = OutputfrLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputfrTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputfrTxt.Text
         If IsNumeric(Inp) = False Then
             MsgBox("Input value is not a number", vbOKOnly)
@@ -421,7 +431,6 @@ Partial Public Class Form1
                             Outp = (Inp * 1)
                     End Select
             End Select
-            ' When either index is -1, this writes the stale Outp left by an earlier conversion.
             OutputfrTxt.Text = Outp
         End If
     End Sub

@@ -15,10 +15,14 @@ Partial Public Class Form1
         OutputhcLb.Text = OutputhcLis.SelectedItem
 
 
-        ' SelectedIndex is -1 when nothing is selected. No Case then matches, and the text box
-        ' shows whatever Outp held from the previous conversion in either converter.
+        ' SelectedIndex is -1 when nothing is selected; the text box is then emptied and nothing
+        ' is converted.
         i = InputhcLis.SelectedIndex
         j = OutputhcLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputhcTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputhcTxt.Text
 
         ' Inp is a String that the multiplications below convert to Double implicitly, and a
@@ -304,7 +308,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Converts with a 9 x 9 table, indices 0 to 8, built like the one in Button14_Click. A -1
-    ''' index from an empty selection matches no Case and leaves the previous Outp on screen.
+    ''' index from an empty selection empties the output box.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
@@ -314,6 +318,10 @@ Partial Public Class Form1
 
         i = InputhfLis.SelectedIndex
         j = OutputhfLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputhfTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputhfTxt.Text
 
         If Not IsNumeric(Inp) Then

@@ -14,10 +14,14 @@ Partial Public Class Form1
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         InputhrLb.Text = InputhrLis.SelectedItem
         OutputhrLb.Text = OutputhrLis.SelectedItem
-        ' With no item selected, SelectedIndex is -1. No case then matches, and Outp keeps
-        ' whatever the previous conversion left in it.
+        ' With no item selected, SelectedIndex is -1; the result box is then emptied and nothing
+        ' is converted.
         i = InputhrLis.SelectedIndex
         j = OutputhrLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputhrTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputhrTxt.Text
         ' This check must stay ahead of the arithmetic. Inp is a String, and the multiplications
         ' below rely on Option Strict Off to convert it implicitly. A non-numeric string would

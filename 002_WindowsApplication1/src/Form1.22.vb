@@ -11,10 +11,14 @@ Partial Public Class Form1
         ' update even when the input is rejected.
         InputlLb.Text = CStr(InputlLis.SelectedItem)
         OutputlLb.Text = CStr(OutputlLis.SelectedItem)
-        ' SelectedIndex is -1 when a list has no selection. Then no Case below matches, Outp is
-        ' left unchanged, and the previous result from either handler is shown again.
+        ' SelectedIndex is -1 when a list has no selection; the result box is then emptied and
+        ' nothing is converted.
         i = InputlLis.SelectedIndex
         j = OutputlLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputlTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputlTxt.Text
         ' The numeric check runs before any CType call, so the conversions below only ever see a
         ' string that IsNumeric accepted.
@@ -241,10 +245,13 @@ Partial Public Class Form1
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         InputmLb.Text = CStr(InputmLis.SelectedItem)
         OutputMlb.Text = CStr(OutputmLis.SelectedItem)
-        ' As with length, a list with no selection gives -1, and the last stored Outp is shown
-        ' again.
+        ' As with length, a list with no selection gives -1 and empties the result box.
         i = InputmLis.SelectedIndex
         j = OutputmLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputmTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputmTxt.Text
         ' Rejected input shows a message and leaves both the result field and Outp untouched.
         If IsNumeric(Inp) = False Then

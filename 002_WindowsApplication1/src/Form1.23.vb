@@ -16,6 +16,10 @@ Partial Public Class Form1
         ' can change as long as their order does not.
         i = InputmiLis.SelectedIndex
         j = OutputmiLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputmiTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputmiTxt.Text
         ' This check must run before any arithmetic. Every Case multiplies the String Inp, which
         ' is converted to a number implicitly and would throw on text such as "abc".
@@ -25,9 +29,8 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' i and j are -1 when a list has no selection, and an index above 12 matches no Case
-        ' either. Outp is then left unchanged, so the box shows the previous result, or 0 before
-        ' the first conversion.
+        ' An index above 12 matches no Case. Outp is then left unchanged, so the box shows the
+        ' previous result, or 0 before the first conversion.
         Select Case i
             ' Row i holds the factors out of unit i. Each factor is the reciprocal of its mirror
             ' entry: row 0 column 1 is 144 and row 1 column 0 is 0.00694444444 (1/144). When

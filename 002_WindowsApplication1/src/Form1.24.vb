@@ -12,10 +12,13 @@ Partial Public Class Form1
 
         ' Both lists must be in the order the table below uses. i is the source unit, j is the
         ' target, and each factor turns one source unit into target units. With no selection the
-        ' index is -1, so no branch matches and Outp keeps its previous value (0 before the first
-        ' conversion).
+        ' index is -1, and the result box is emptied instead.
         i = InputmoLis.SelectedIndex
         j = OutputmoLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputmoTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputmoTxt.Text
         If IsNumeric(Inp) = False Then
             MessageBox.Show("Input value is not a number")

@@ -6,11 +6,14 @@ Partial Public Class Form1
         ' chosen units even when the input is rejected.
         InputpoLb.Text = InputpoLis.SelectedItem 'Get the selected item in Inputpolis
         OutputpoLb.Text = OutputpoLis.SelectedItem 'Get the selected item in Outputpolis
-        ' SelectedIndex is -1 when a list has nothing selected. Then no Case matches and Outp
-        ' keeps whatever the previous click left, which is 0 on the first click. That stale value
-        ' is still written to OutputpoTxt.
+        ' SelectedIndex is -1 when a list has nothing selected; OutputpoTxt is then emptied and
+        ' nothing is converted.
         i = InputpoLis.SelectedIndex 'Get the index to InputpoLis
         j = OutputpoLis.SelectedIndex 'Get the index to OutputpoLis
+        If i = -1 Or j = -1 Then
+            OutputpoTxt.Text = ""
+            Exit Sub
+        End If
 
         Inp = InputpoTxt.Text 'Get the input value
 

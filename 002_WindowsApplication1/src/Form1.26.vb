@@ -10,10 +10,14 @@ Partial Public Class Form1
         ' the warning appears and the result box is left as it was.
         InputprLb.Text = InputprLis.SelectedItem
         OutputprLb.Text = OutputprLis.SelectedItem
-        ' If a list has no selection, SelectedIndex is -1. No Case below then matches, and this
-        ' call does not assign Outp before it is written to the output box.
+        ' If a list has no selection, SelectedIndex is -1; the output box is then emptied and
+        ' nothing is converted.
         i = InputprLis.SelectedIndex
         j = OutputprLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputprTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputprTxt.Text
         ' IsNumeric returns False for an empty box, so an empty entry gets the warning and never
         ' reaches the arithmetic. It follows the current culture's number format, so the same text

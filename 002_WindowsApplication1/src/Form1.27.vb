@@ -13,6 +13,10 @@ Partial Public Class Form1
         ' and a new column.
         i = InputstLis.SelectedIndex()
         j = OutputstLis.SelectedIndex()
+        If i = -1 Or j = -1 Then
+            OutputstTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputstTxt.Text
 
         ' IsNumeric and CDbl both follow the current culture, so the separators that are accepted

@@ -11,10 +11,14 @@ Partial Public Class Form1
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         InputsuLb.Text = InputsuLis.SelectedItem
         OutputsuLb.Text = OutputsuLis.SelectedItem
-        ' SelectedIndex is -1 when nothing is picked. Then no Case below matches, and Outp keeps
-        ' the value from the previous conversion, or 0 on the first click.
+        ' SelectedIndex is -1 when nothing is picked; the result box is then emptied and nothing
+        ' is converted.
         i = InputsuLis.SelectedIndex
         j = OutputsuLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputsuTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputsuTxt.Text
         ' This check must stay before the arithmetic, because the implicit conversion throws
         ' InvalidCastException on a non-numeric string.

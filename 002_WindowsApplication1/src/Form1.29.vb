@@ -11,10 +11,14 @@ Partial Public Class Form1
         ' value is then rejected.
         InputthLb.Text = InputthLis.SelectedItem
         OutputthLb.Text = OutputthLis.SelectedItem
-        ' SelectedIndex is -1 when a list has no selection. No Case then matches, and Outp keeps
-        ' the value from the previous click, which is 0 before the first one.
+        ' SelectedIndex is -1 when a list has no selection; the result box is then emptied and
+        ' nothing is converted.
         i = InputthLis.SelectedIndex
         j = OutputthLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputthTxt.Text = ""
+            Exit Sub
+        End If
         ' Inp stays a String here. The conversion to a number happens inside each multiplication
         ' below.
         Inp = InputthTxt.Text

@@ -12,10 +12,14 @@ Partial Public Class Form1
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         InputtoLb.Text = InputtoLis.SelectedItem
         OutputtoLb.Text = OutputtoLis.SelectedItem
-        ' SelectedIndex is -1 when nothing is selected. That falls into Case Else, so no new value
-        ' is computed and the old Outp is shown again.
+        ' SelectedIndex is -1 when nothing is selected; the result box is then emptied and
+        ' nothing is converted.
         i = InputtoLis.SelectedIndex
         j = OutputtoLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputtoTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputtoTxt.Text
         ' This check must run before the Select. The arithmetic below converts the text to a
         ' number implicitly and would throw on non-numeric text.
@@ -218,6 +222,10 @@ Partial Public Class Form1
         OutputtmpLb.Text = OutputtmpLis.SelectedItem
         i = InputtmpLis.SelectedIndex
         j = OutputtmpLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputtmpTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputtmpTxt.Text
         If Not IsNumeric(Inp) Then
             MessageBox.Show("Input value is not a number")

@@ -12,10 +12,14 @@ Partial Public Class Form1
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         InputvisaLb.Text = InputvisaLis.SelectedItem
         OutputvisaLb.Text = OutputvisaLis.SelectedItem
-        ' SelectedIndex is -1 when a list has no selection. No case then matches, so Outp keeps
-        ' the value from the previous click and that value is shown again.
+        ' SelectedIndex is -1 when a list has no selection; the result box is then emptied and
+        ' nothing is converted.
         i = InputvisaLis.SelectedIndex
         j = OutputvisaLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputvisaTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputvisaTxt.Text
         ' This check must run before the table. An empty or non-numeric string would otherwise
         ' throw InvalidCastException at the first multiplication. The unit labels above are

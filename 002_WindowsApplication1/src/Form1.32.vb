@@ -14,6 +14,10 @@ Partial Public Class Form1
         OutputviskLb.Text = OutputviskLis.SelectedItem
         i = InputviskLis.SelectedIndex
         j = OutputviskLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputviskTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputviskTxt.Text
         ' Inp stays a String. Under Option Strict Off each multiplication below converts it to a
         ' number at run time, and this check stops that conversion from throwing on text such as
@@ -27,7 +31,7 @@ Partial Public Class Form1
 
         ' Rows are the source index i and columns the target index j, so the order of items in
         ' both lists must match these Case numbers. When either list has no selection its index is
-        ' -1, no Case matches, and Outp keeps its previous value (0 before any conversion).
+        ' -1, and the output box was emptied above.
         Select Case i
             Case 0
                 Select Case j
@@ -170,6 +174,10 @@ Partial Public Class Form1
         OutputvolLb.Text = OutputvolLis.SelectedItem
         i = InputvolLis.SelectedIndex
         j = OutputvolLis.SelectedIndex
+        If i = -1 Or j = -1 Then
+            OutputvolTxt.Text = ""
+            Exit Sub
+        End If
         Inp = InputvolTxt.Text
         If Not IsNumeric(Inp) Then
             MsgBox("Input value is not a number", 0)
@@ -418,8 +426,8 @@ Partial Public Class Form1
                         Outp = Inp * 1
                 End Select
         End Select
-        ' The output box is only updated after a successful parse, and it keeps the old result if
-        ' either list has no selection.
+        ' The output box is only updated after a successful parse, and it is emptied if either
+        ' list has no selection.
         OutputvolTxt.Text = Outp
     End Sub
 
