@@ -84,12 +84,12 @@ Public Class DesignCalculatorTests
                 PickCase(form, "ListBox3", 0)
                 Enter(form, "TxtbL", "1", "TxtbE", "200", "TxtbI", "1")
                 Assert.Empty(Click(form, "Button4"))
-                ' PI^2 * 200 * 1 / (2 * 1^2)
-                Assert.Equal(986.960, Value(form, "TxtPcr"), 3)
+                ' PI^2 * 200 * 1 / (2 * 1)^2
+                Assert.Equal(493.480, Value(form, "TxtPcr"), 3)
             End Sub)
     End Sub
 
-    ''' <summary>Cases 85 and 86 take k from the band that y/L falls in: Pcr = PI^2 E I / (k L^2), here PI^2 / k.</summary>
+    ''' <summary>Cases 85 and 86 take k from the band that y/L falls in: Pcr = PI^2 E I / (k L)^2, here PI^2 / k^2.</summary>
     <Theory>
     <InlineData(4, "1.5", 1.9)>
     <InlineData(4, "2.5", 1.7)>
@@ -103,7 +103,7 @@ Public Class DesignCalculatorTests
                 PickCase(form, "ListBox3", index)
                 Enter(form, "TxtbL", "10", "TxtbE", "100", "TxtbI", "1", "Txtby", y)
                 Assert.Empty(Click(form, "Button4"))
-                Assert.Equal(Math.PI ^ 2 / k, Value(form, "TxtPcr"), 4)
+                Assert.Equal(Math.PI ^ 2 / k ^ 2, Value(form, "TxtPcr"), 4)
             End Sub)
     End Sub
 

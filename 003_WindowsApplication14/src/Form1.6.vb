@@ -434,17 +434,17 @@ Partial Public Class Form1
         Select Case Number
             Case Is = 81
                 Bucklechk()
-                ' Example: E=200, I=1, L=1 gives varPcr = 9.8696*200/2 = 986.96.
-                varPcr = (Math.PI ^ 2 * Ec * I) / ((2 * L ^ 2))
+                ' Example: E=200, I=1, L=1 gives varPcr = 9.8696*200/4 = 493.48.
+                varPcr = (Math.PI ^ 2 * Ec * I) / ((2 * L) ^ 2)
 
             Case Is = 82
                 Bucklechk()
-                varPcr = (Math.PI ^ 2 * Ec * I) / ((0.69 * L ^ 2))
+                varPcr = (Math.PI ^ 2 * Ec * I) / ((0.69 * L) ^ 2)
 
             Case Is = 83
                 Bucklechk()
-                ' 0.49/0.98 equals 0.5, so the divisor is 0.5*L^2.
-                varPcr = (Math.PI ^ 2 * Ec * I) / ((0.49 / 0.98) * L ^ 2)
+                ' 0.49/0.98 equals 0.5, so the divisor is (0.5*L)^2.
+                varPcr = (Math.PI ^ 2 * Ec * I) / ((0.49 / 0.98) * L) ^ 2
 
             Case Is = 84
                 Bucklechk()
@@ -484,7 +484,7 @@ Partial Public Class Form1
                         k = 1
                     End If
 
-                    varPcr = (Math.PI ^ 2 * Ec * I) / ((k) * L ^ 2)
+                    varPcr = (Math.PI ^ 2 * Ec * I) / ((k) * L) ^ 2
                 End If
             Case Is = 86
                 If IsNumeric(Txtby.Text) = False Then
@@ -519,7 +519,7 @@ Partial Public Class Form1
                         k = 0.69
                     End If
 
-                    varPcr = (Math.PI ^ 2 * Ec * I) / (k * L ^ 2)
+                    varPcr = (Math.PI ^ 2 * Ec * I) / (k * L) ^ 2
                 End If
         End Select
         ' The value is converted to text with the current culture's number format.

@@ -939,7 +939,7 @@ Partial Class Form1
         Me.ListBox3.Name = "ListBox3"
         Me.ListBox3.Size = New System.Drawing.Size(240, 95)
         Me.ListBox3.TabIndex = 1
-        Me.ListBox3.Items.AddRange(New Object() {"Pcr = PI E I / (2 L^2)", "Pcr = PI E I / (0.69 L^2)", "Pcr = PI E I / (0.5 L^2)", "Pcr = PI E I / L^2", "Pcr = PI E I / (k L^2), k 2 to 1 by y/L", "Pcr = PI E I / (k L^2), k 2 to 0.69 by y/L"})
+        Me.ListBox3.Items.AddRange(New Object() {"Pcr = PI^2 E I / (2 L)^2", "Pcr = PI^2 E I / (0.69 L)^2", "Pcr = PI^2 E I / (0.5 L)^2", "Pcr = PI^2 E I / L^2", "Pcr = PI^2 E I / (k L)^2, k 2 to 1 by y/L", "Pcr = PI^2 E I / (k L)^2, k 2 to 0.69 by y/L"})
         '
         'Pcbcase1
         '
