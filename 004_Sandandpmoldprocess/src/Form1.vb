@@ -185,7 +185,6 @@ Public Class Form1
         LbDRC.Visible = True ' If it was Visible = False
         TxtDRC.Visible = True ' IF it was Visible = False
         varTT = 1
-        varTTT = 1
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged

@@ -3,10 +3,9 @@
 ''' </summary>
 Module Module1
 
-    ' Flags set by the radio buttons: mould type, gating system, bottom gating, units
+    ' Flags set by the radio buttons: mould type, gating system, units
     Public varT As Integer
     Public varTT As Integer
-    Public varTTT As Integer
     Public varUnit As Integer
 
     ' Inputs
