@@ -5,12 +5,12 @@ Public Class PQ2Tests
     ' Machine data, then input parameters, top to bottom, in English units.
     Private Shared ReadOnly English As String() = {
         "TxtLockForce", "800", "TxtDsveloc", "200", "TxtMaxHP", "2000", "TxtTotalSW", "10", "TxtDistStF", "2", "TxtBoreD", "6", "TxtIR", "2", "TxtSF", "20",
-        "TxtGA", "0.5", "TxtWPandO", "8", "TxtWrandB", "2", "TxtDofM", "0.1", "TxtProjA", "100", "TxtCoD", "0.6", "TftPofMax", "80", "TxtPD", "3",
+        "TxtGA", "0.5", "TxtWPandO", "8", "TxtWrandB", "2", "TxtDofM", "0.1", "TxtProjA", "100", "TxtCoD", "0.6", "TxtPofMax", "80", "TxtPD", "3",
         "TxtMOPPR", "1500", "TxtMMP", "8000", "TxtTPS", "20", "TxtBL", "1", "TxtPofP", "0"}
 
     Private Shared ReadOnly SI As String() = {
         "TxtLockForce", "500", "TxtDsveloc", "5000", "TxtMaxHP", "14", "TxtTotalSW", "4.5", "TxtDistStF", "50", "TxtBoreD", "150", "TxtIR", "2", "TxtSF", "20",
-        "TxtGA", "200", "TxtWPandO", "3.6", "TxtWrandB", "0.9", "TxtDofM", "0.0000027", "TxtProjA", "20000", "TxtCoD", "0.6", "TftPofMax", "80", "TxtPD", "70",
+        "TxtGA", "200", "TxtWPandO", "3.6", "TxtWrandB", "0.9", "TxtDofM", "0.0000027", "TxtProjA", "20000", "TxtCoD", "0.6", "TxtPofMax", "80", "TxtPD", "70",
         "TxtMOPPR", "14", "TxtMMP", "60", "TxtTPS", "500", "TxtBL", "25", "TxtPofP", "20"}
 
     ''' <summary>Opens the input window as Sub Main does, with the shared values as at start, runs the test, and closes every window.</summary>

@@ -47,7 +47,7 @@ Partial Class FrmInput
         Me.LbMOPPR = New System.Windows.Forms.Label
         Me.TxtPD = New System.Windows.Forms.TextBox
         Me.LbPD = New System.Windows.Forms.Label
-        Me.TftPofMax = New System.Windows.Forms.TextBox
+        Me.TxtPofMax = New System.Windows.Forms.TextBox
         Me.LbPofMax = New System.Windows.Forms.Label
         Me.TxtCoD = New System.Windows.Forms.TextBox
         Me.LbCoD = New System.Windows.Forms.Label
@@ -204,7 +204,7 @@ Partial Class FrmInput
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TxtPofP, Me.LbPofP, Me.TxtBL, Me.LbBL, Me.TxtTPS, Me.LbTPS, Me.TxtMMP, Me.LbMMP, Me.TxtMOPPR, Me.LbMOPPR, Me.TxtPD, Me.LbPD, Me.TftPofMax, Me.LbPofMax, Me.TxtCoD, Me.LbCoD, Me.TxtProjA, Me.LbProjA, Me.TxtDofM, Me.LbDofM, Me.TxtWrandB, Me.LbWrandB, Me.TxtWPandO, Me.LbWPandO, Me.TxtGA, Me.LbGA})
+        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.TxtPofP, Me.LbPofP, Me.TxtBL, Me.LbBL, Me.TxtTPS, Me.LbTPS, Me.TxtMMP, Me.LbMMP, Me.TxtMOPPR, Me.LbMOPPR, Me.TxtPD, Me.LbPD, Me.TxtPofMax, Me.LbPofMax, Me.TxtCoD, Me.LbCoD, Me.TxtProjA, Me.LbProjA, Me.TxtDofM, Me.LbDofM, Me.TxtWrandB, Me.LbWrandB, Me.TxtWPandO, Me.LbWPandO, Me.TxtGA, Me.LbGA})
         Me.GroupBox2.Location = New System.Drawing.Point(310, 24)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(272, 368)
@@ -302,13 +302,13 @@ Partial Class FrmInput
         Me.LbPD.Size = New System.Drawing.Size(190, 23)
         Me.LbPD.TabIndex = 14
         '
-        'TftPofMax
+        'TxtPofMax
         '
-        Me.TftPofMax.Location = New System.Drawing.Point(210, 174)
-        Me.TftPofMax.Name = "TftPofMax"
-        Me.TftPofMax.Size = New System.Drawing.Size(50, 20)
-        Me.TftPofMax.TabIndex = 13
-        Me.TftPofMax.Text = ""
+        Me.TxtPofMax.Location = New System.Drawing.Point(210, 174)
+        Me.TxtPofMax.Name = "TxtPofMax"
+        Me.TxtPofMax.Size = New System.Drawing.Size(50, 20)
+        Me.TxtPofMax.TabIndex = 13
+        Me.TxtPofMax.Text = ""
         '
         'LbPofMax
         '
@@ -495,7 +495,7 @@ Partial Class FrmInput
     Friend WithEvents LbPofMax As System.Windows.Forms.Label
     Friend WithEvents LbPD As System.Windows.Forms.Label
     Friend WithEvents LbMOPPR As System.Windows.Forms.Label
-    Friend WithEvents TftPofMax As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPofMax As System.Windows.Forms.TextBox
     Friend WithEvents LbMMP As System.Windows.Forms.Label
     Friend WithEvents LbTPS As System.Windows.Forms.Label
     Friend WithEvents TxtTPS As System.Windows.Forms.TextBox

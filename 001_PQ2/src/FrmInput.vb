@@ -196,18 +196,18 @@ Public Class FrmInput
                 Exit Sub
             End If
             varCD = CType(TxtCoD.Text, Single)
-            If IsNumeric(TftPofMax.Text) = False Then
+            If IsNumeric(TxtPofMax.Text) = False Then
                 MessageBox.Show("Percent of Maximum Shot Speed value is not a number", "0")
-                TftPofMax.Text = ""
-                TftPofMax.Focus()
+                TxtPofMax.Text = ""
+                TxtPofMax.Focus()
                 Exit Sub
-            ElseIf CType(TftPofMax.Text, Double) = 0 Then
+            ElseIf CType(TxtPofMax.Text, Double) = 0 Then
                 MessageBox.Show("Percent of Maximum Shot Speed value is 0", "0")
-                TftPofMax.Text = ""
-                TftPofMax.Focus()
+                TxtPofMax.Text = ""
+                TxtPofMax.Focus()
                 Exit Sub
             End If
-            varPM = CType(TftPofMax.Text, Single)
+            varPM = CType(TxtPofMax.Text, Single)
             If IsNumeric(TxtPD.Text) = False Then
                 MessageBox.Show("Plunger Diameter value is not a number", "0")
                 TxtPD.Text = ""
@@ -331,7 +331,7 @@ Public Class FrmInput
             varSPM = 3.14 * (varPD ^ 2) / 4 * (varPFSS / 100)
             ' Circular segment area r^2*(angle - sin angle)/2 with the angle in radians, starting
             ' at 179 degrees, just under half the bore area.
-            varSone = ((varPD / 2) ^ 2) * (3.141592653589793 * varAr / 3.14 - Math.Sin(varAr)) / 2
+            varSone = ((varPD / 2) ^ 2) * (Math.PI * varAr / 3.14 - Math.Sin(varAr)) / 2
 
             ' Steps the angle down 0.1 degree at a time until the segment no longer exceeds the
             ' target area. At exactly 50 percent the target exceeds the 179 degree segment and the
@@ -339,7 +339,7 @@ Public Class FrmInput
             While varSone > varSPM
                 varA = varA - 0.1
                 varAr = varA / 57.29578
-                varSone = ((varPD / 2) ^ 2) * (3.141592653589793 * varAr / 3.141592653589793 - Math.Sin(varAr)) / 2
+                varSone = ((varPD / 2) ^ 2) * (Math.PI * varAr / Math.PI - Math.Sin(varAr)) / 2
             End While
 
             ' Distance from bore centre to the chord for this angle.
@@ -348,7 +348,7 @@ Public Class FrmInput
             ' which chord distance is used.
             varAtwo = varA + 0.1
             varAr = varAtwo / 57.29578
-            varStwo = ((varPD / 2) ^ 2) * (3.141592653589793 * varAr / 3.141592653589793 - Math.Sin(varAr)) / 2
+            varStwo = ((varPD / 2) ^ 2) * (Math.PI * varAr / Math.PI - Math.Sin(varAr)) / 2
             varLtwo = varPD / 2 * Math.Cos(varAr / 2)
 
             varDeltOne = varSPM - varSone
@@ -366,7 +366,7 @@ Public Class FrmInput
                 varH = varPD / 2 - varL
             End If
 
-            varY = Math.Atan((varPD - varH) / varRFP) * (3.141592653589793 / 180)
+            varY = Math.Atan((varPD - varH) / varRFP) * (Math.PI / 180)
             ' Exactly half full is set directly to the centre height.
             If varPFSS = 50 Then
                 varH = varPD / 2
@@ -381,7 +381,7 @@ Public Class FrmInput
             End If
 
             ' 6 degrees in radians. Its tangent feeds the acceleration term.
-            varY = 6 * 3.141592653589793 / 180   'Slow Shot Acceleration Out of SP, "a slow"
+            varY = 6 * Math.PI / 180   'Slow Shot Acceleration Out of SP, "a slow"
             varZ = Math.Tan(varY)
             varPacc = 0.667 * (varC ^ 2) / (varTPS + varBL)
             varStroke = 0
@@ -463,7 +463,7 @@ Public Class FrmInput
             TxtDofM.Text = varDM
             TxtProjA.Text = varPA
             TxtCoD.Text = varCD
-            TftPofMax.Text = varPM
+            TxtPofMax.Text = varPM
             TxtPD.Text = varPD
             TxtMOPPR.Text = varMOPPR
             TxtMMP.Text = varMMP
@@ -521,7 +521,7 @@ Public Class FrmInput
     ''' <summary>
     ''' SI counterpart of the English handler. It also runs on uncheck.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbSI.CheckedChanged
+    Private Sub RbSI_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbSI.CheckedChanged
         varUnit = 2
         LbLF.Text = "Locking Force (T)"
         LbDsveloc.Text = "Dry Shot Velocity (mm/sec)"
@@ -580,7 +580,7 @@ Public Class FrmInput
         TxtDofM.Text = ""
         TxtProjA.Text = ""
         TxtCoD.Text = ""
-        TftPofMax.Text = ""
+        TxtPofMax.Text = ""
         TxtPD.Text = ""
         TxtMOPPR.Text = ""
         TxtMMP.Text = ""

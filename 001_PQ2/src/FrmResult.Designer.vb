@@ -51,7 +51,7 @@ Partial Class FrmResult
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents TxtPPR As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents lbSFP As System.Windows.Forms.Label
+    Friend WithEvents LbSFP As System.Windows.Forms.Label
     Friend WithEvents LbH As System.Windows.Forms.Label
     Friend WithEvents TxtH As System.Windows.Forms.TextBox
     Friend WithEvents TxtPDm As System.Windows.Forms.TextBox
@@ -78,7 +78,7 @@ Partial Class FrmResult
         Me.TxtMVA = New System.Windows.Forms.TextBox
         Me.LbRFP = New System.Windows.Forms.Label
         Me.TxtRFP = New System.Windows.Forms.TextBox
-        Me.lbSFP = New System.Windows.Forms.Label
+        Me.LbSFP = New System.Windows.Forms.Label
         Me.TxtSFP = New System.Windows.Forms.TextBox
         Me.LbSlowatpr = New System.Windows.Forms.Label
         Me.TxtPPR = New System.Windows.Forms.TextBox
@@ -125,7 +125,7 @@ Partial Class FrmResult
         Me.GroupBox1.Controls.Add(Me.TxtMVA)
         Me.GroupBox1.Controls.Add(Me.LbRFP)
         Me.GroupBox1.Controls.Add(Me.TxtRFP)
-        Me.GroupBox1.Controls.Add(Me.lbSFP)
+        Me.GroupBox1.Controls.Add(Me.LbSFP)
         Me.GroupBox1.Controls.Add(Me.TxtSFP)
         Me.GroupBox1.Controls.Add(Me.LbSlowatpr)
         Me.GroupBox1.Controls.Add(Me.TxtPPR)
@@ -273,13 +273,13 @@ Partial Class FrmResult
         Me.TxtRFP.TabIndex = 16
         Me.TxtRFP.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'lbSFP
+        'LbSFP
         '
-        Me.lbSFP.Location = New System.Drawing.Point(8, 184)
-        Me.lbSFP.Name = "lbSFP"
-        Me.lbSFP.Size = New System.Drawing.Size(272, 24)
-        Me.lbSFP.TabIndex = 19
-        Me.lbSFP.Text = "Sleeve Full Position  (in)"
+        Me.LbSFP.Location = New System.Drawing.Point(8, 184)
+        Me.LbSFP.Name = "LbSFP"
+        Me.LbSFP.Size = New System.Drawing.Size(272, 24)
+        Me.LbSFP.TabIndex = 19
+        Me.LbSFP.Text = "Sleeve Full Position  (in)"
         '
         'TxtSFP
         '

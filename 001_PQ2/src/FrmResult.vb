@@ -37,7 +37,7 @@ Public Class FrmResult
             LbFSV.Text = "Fast Shot Velocity (in/sec)"
             LbPP.Text = "Process Pressure (PSI)"
             LbMF.Text = "Metal Flow (in^3/sec)"
-            lbSFP.Text = "Sleeve Full Position (in)"
+            LbSFP.Text = "Sleeve Full Position (in)"
             LbRFP.Text = "Runner Full Position (in)"
             LbMVA.Text = "Minimum Ventilation Area (in^2)"
             LbSSVSF.Text = "Slow Shot Velocity at Sleeve Full Position (in/sec)"
@@ -58,7 +58,7 @@ Public Class FrmResult
             LbFSV.Text = "Fast Shot Velocity (mm/sec)"
             LbPP.Text = "Process Pressure (mPa)"
             LbMF.Text = "Metal Flow (m^3/sec)"
-            lbSFP.Text = "Sleeve Full Position (mm)"
+            LbSFP.Text = "Sleeve Full Position (mm)"
             LbRFP.Text = "Runner Full Position (mm)"
             LbMVA.Text = "Minimum Ventilation Area (mm^2)"
             LbSSVSF.Text = "Slow Shot Velocity at Sleeve Full Position (mm/sec)"
@@ -134,7 +134,7 @@ Public Class FrmResult
 
         ' Static pressure scales with (varBD/varPD)^2; with varBD 4 and varPD 2 it is four times
         ' varMHP.
-        varSP = CInt(varMHP * (varBD ^ 2) / varPD ^ 2)
+        varSP = varMHP * (varBD ^ 2) / varPD ^ 2
 
 
         varVprel = varPD ^ 2 * 3.14 / 4 / varGA * (varPM / 100) * varDSV
@@ -145,15 +145,15 @@ Public Class FrmResult
         varQp = varSP / (varSP / varQsq + varPrel / varQsq)
 
         ' So varPr = varSP*varPrel/(varSP + varPrel); with both at 1000 it gives 500.
-        varPr = CInt(varQp * varPrel / varQsq)
-        varGv = CInt(varCD * (2 * varG / varDM * varPr) ^ 0.5)
-        varQ = CInt(varGv * varGA)
+        varPr = varQp * varPrel / varQsq
+        varGv = varCD * (2 * varG / varDM * varPr) ^ 0.5
+        varQ = varGv * varGA
 
         varTime = varWPO / varDM / varQ
         varFT = 110 * (varWPO / varDM + varBD * (varPD ^ 2 * 3.14 / 4)) / (varPD ^ 2 * 3.14 / 4 * (varTPS - varBL))
-        varOF = CInt(varSP * varPA * ((varSF + 100) / 100) / varConvert)
+        varOF = varSP * varPA * ((varSF + 100) / 100) / varConvert
 
-        varFSV = CInt(varGv / (varPD ^ 2 * 3.14 / 4 / varGA))
+        varFSV = varGv / (varPD ^ 2 * 3.14 / 4 / varGA)
 
         varPW = varWPO / (varDM * varCNV)
         varWA = varPW * varAD

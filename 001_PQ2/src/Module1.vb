@@ -5,13 +5,6 @@
 Module Module1
 
     ''' <summary>
-    ''' Form references stay Nothing until code assigns a form to them.
-    ''' </summary>
-    Public FrmResult As Form
-
-    Public Form1 As Form
-
-    ''' <summary>
     ''' A Single keeps only about 7 significant digits.
     ''' </summary>
     Public varAD As Single
@@ -20,7 +13,6 @@ Module Module1
     Public varSFP As Single
     Public varRFP As Single
     Public varWAE As Single
-    Public varDofA As Single
     Public varGasC As Single
     Public varTofA As Single
     Public varCNV As Single
@@ -31,7 +23,6 @@ Module Module1
     Public varH As Single
     Public varCone As Single
     Public varCtwo As Single
-    Public varAStroke As Single
     Public varC As Single
     Public varZ As Single
     Public varPacc As Single
@@ -40,11 +31,6 @@ Module Module1
     Public varSlowVel As Single
     Public vardt As Single
     Public varTimeStr As Single
-    ''' <summary>
-    ''' Integer fields round a fractional value assigned to them to the nearest even whole number,
-    ''' so 2.5 stores 2 and 3.5 stores 4.
-    ''' </summary>
-    Public varI As Integer
     Public varSlowatpr As Single
     Public varStrWprf As Single
     Public varVRV As Single
@@ -71,10 +57,6 @@ Module Module1
     Public varY As Single
     Public a As Integer
 
-    Public FrmInput As Form
-    Public Form2 As Form
-
-    '-------global dec for Refrigeration-----
     Public varLF As Double
     ''' <summary>
     ''' A Double keeps about 15 significant digits.
@@ -108,7 +90,6 @@ Module Module1
     Public varQp As Single
     Public varFSV As Integer
     Public varFT As Single
-    '-----------that's all------------------
 
     Public varTime As Single
     Public varTPS As Single
