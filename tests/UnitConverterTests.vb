@@ -16,7 +16,7 @@ Public Class UnitConverterTests
     <InlineData("Acceleration", "ConvertBtn", "InputLis", "OutputLis", "InputTxt", "OutputTxt", 0, 9, 2 * 0.0000235185185)>
     <InlineData("Angle", "Button1", "InputAng", "OutputAng", "AnginTxt", "AngoutTxt", 0, 4, 2 * 63.6619772368)>
     <InlineData("Area", "Button2", "InputArealis", "OutputArealis", "AreainTxt", "AreaoutTxt", 0, 9, 2 * 0.00000083612736)>
-    <InlineData("Density", "Button3", "DensinLis", "DensoutLis", "InputdenTxt", "OutputdenTxt", 0, 7, 2 * 0.0310809502)>
+    <InlineData("Density", "Button3", "InputdenLis", "OutputdenLis", "InputdenTxt", "OutputdenTxt", 0, 7, 2 * 0.0310809502)>
     <InlineData("Energy and work", "Button4", "InputenLis", "OutputenLis", "InputenTxt", "OutputenTxt", 7, 5, 2 * 860.420650096)>
     <InlineData("Velocity (Linear)", "Button5", "InputvlLis", "OutputvlLis", "InputvlTxt", "OutputvlTxt", 0, 14, 2 * 1.09728)>
     <InlineData("Velocity (Angular)", "Button6", "InputvaLis", "OutputvaLis", "InputvaTxt", "OutputvaTxt", 0, 5, 2 * 6)>

@@ -14,8 +14,8 @@ Partial Public Class Form1
         OutputAng.SelectedIndex = j
         InputArealis.SelectedIndex = i 'Units for Area measurement
         OutputArealis.SelectedIndex = j
-        DensinLis.SelectedIndex = i
-        DensoutLis.SelectedIndex = j
+        InputdenLis.SelectedIndex = i
+        OutputdenLis.SelectedIndex = j
         InputenLis.SelectedIndex = i 'Units for Energy measurement
         OutputenLis.SelectedIndex = j
         InputvlLis.SelectedIndex = i
@@ -78,19 +78,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
     Private Sub OutputLis_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputLis.SelectedIndexChanged
-
-    End Sub
-
-    Private Sub InputTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    Private Sub OutputTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
@@ -110,7 +98,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub InputTxt_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputTxt.TextChanged
+    Private Sub InputTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputTxt.TextChanged
 
     End Sub
 
@@ -401,12 +389,12 @@ Partial Public Class Form1
 #End Region
 #Region "Angle"
 
-    Private Sub OutputTxt_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputTxt.TextChanged
+    Private Sub OutputTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputTxt.TextChanged
         j = InputAng.SelectedIndex
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The labels are set before the numeric check, so they change even when the input is
         ' rejected.
         AnginLb.Text = InputAng.SelectedItem

@@ -4,19 +4,19 @@ Partial Public Class Form1
     Private Sub GroupBox7_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox7.Enter
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputenLb.Click
+    Private Sub OutputenLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputenLb.Click
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputenLb.Click
+    Private Sub InputenLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputenLb.Click
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputenTxt.TextChanged
+    Private Sub InputenTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputenTxt.TextChanged
     End Sub
 
     Private Sub GroupBox8_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox8.Enter
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputenTxt.TextChanged
+    Private Sub OutputenTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputenTxt.TextChanged
     End Sub
 
     ''' <summary>
@@ -314,11 +314,11 @@ Partial Public Class Form1
     ''' writes to the same Inp, i, j and Outp fields.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        InputdenLb.Text = DensinLis.SelectedItem
-        OutputdenLib.Text = DensoutLis.SelectedItem
+        InputdenLb.Text = InputdenLis.SelectedItem
+        OutputdenLb.Text = OutputdenLis.SelectedItem
         ' As with the area lists, -1 here empties the output box.
-        i = DensinLis.SelectedIndex
-        j = DensoutLis.SelectedIndex
+        i = InputdenLis.SelectedIndex
+        j = OutputdenLis.SelectedIndex
         If i = -1 Or j = -1 Then
             OutputdenTxt.Text = ""
             Exit Sub

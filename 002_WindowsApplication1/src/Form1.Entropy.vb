@@ -134,11 +134,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox2_TextChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputflTxt.TextChanged
+    Private Sub InputflTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputflTxt.TextChanged
 
     End Sub
 
-    Private Sub TextBox1_TextChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputflTxt.TextChanged
+    Private Sub OutputflTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputflTxt.TextChanged
 
     End Sub
 
@@ -146,11 +146,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Label2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputflLb.Click
+    Private Sub InputflLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputflLb.Click
 
     End Sub
 
-    Private Sub Label1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputflLb.Click
+    Private Sub OutputflLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputflLb.Click
 
     End Sub
 End Class

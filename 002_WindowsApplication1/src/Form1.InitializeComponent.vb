@@ -56,7 +56,7 @@ Partial Public Class Form1
         Me.GroupBox36 = New System.Windows.Forms.GroupBox
         Me.InputlLis = New System.Windows.Forms.ListBox
         Me.Mass = New System.Windows.Forms.TabPage
-        Me.OutputMlb = New System.Windows.Forms.Label
+        Me.OutputmLb = New System.Windows.Forms.Label
         Me.InputmLb = New System.Windows.Forms.Label
         Me.Button19 = New System.Windows.Forms.Button
         Me.OutputmTxt = New System.Windows.Forms.TextBox
@@ -106,15 +106,15 @@ Partial Public Class Form1
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.InputArealis = New System.Windows.Forms.ListBox
         Me.Density = New System.Windows.Forms.TabPage
-        Me.OutputdenLib = New System.Windows.Forms.Label
+        Me.OutputdenLb = New System.Windows.Forms.Label
         Me.InputdenLb = New System.Windows.Forms.Label
         Me.Button3 = New System.Windows.Forms.Button
         Me.OutputdenTxt = New System.Windows.Forms.TextBox
         Me.InputdenTxt = New System.Windows.Forms.TextBox
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
-        Me.DensoutLis = New System.Windows.Forms.ListBox
+        Me.OutputdenLis = New System.Windows.Forms.ListBox
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
-        Me.DensinLis = New System.Windows.Forms.ListBox
+        Me.InputdenLis = New System.Windows.Forms.ListBox
         Me.Energy = New System.Windows.Forms.TabPage
         Me.OutputenLb = New System.Windows.Forms.Label
         Me.InputenLb = New System.Windows.Forms.Label
@@ -295,7 +295,7 @@ Partial Public Class Form1
         Me.InputvlLis = New System.Windows.Forms.ListBox
         Me.GroupBox10 = New System.Windows.Forms.GroupBox
         Me.OutputvlLis = New System.Windows.Forms.ListBox
-        Me.Viscocityabsolute = New System.Windows.Forms.TabPage
+        Me.ViscosityAbsolute = New System.Windows.Forms.TabPage
         Me.Button29 = New System.Windows.Forms.Button
         Me.OutputvisaTxt = New System.Windows.Forms.TextBox
         Me.GroupBox57 = New System.Windows.Forms.GroupBox
@@ -305,7 +305,7 @@ Partial Public Class Form1
         Me.InputvisaTxt = New System.Windows.Forms.TextBox
         Me.GroupBox58 = New System.Windows.Forms.GroupBox
         Me.OutputvisaLis = New System.Windows.Forms.ListBox
-        Me.Viscositykinematic = New System.Windows.Forms.TabPage
+        Me.ViscosityKinematic = New System.Windows.Forms.TabPage
         Me.Button30 = New System.Windows.Forms.Button
         Me.OutputviskTxt = New System.Windows.Forms.TextBox
         Me.GroupBox59 = New System.Windows.Forms.GroupBox
@@ -413,10 +413,10 @@ Partial Public Class Form1
         Me.VelocityLinear.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
         Me.GroupBox10.SuspendLayout()
-        Me.Viscocityabsolute.SuspendLayout()
+        Me.ViscosityAbsolute.SuspendLayout()
         Me.GroupBox57.SuspendLayout()
         Me.GroupBox58.SuspendLayout()
-        Me.Viscositykinematic.SuspendLayout()
+        Me.ViscosityKinematic.SuspendLayout()
         Me.GroupBox59.SuspendLayout()
         Me.GroupBox60.SuspendLayout()
         Me.Volume.SuspendLayout()
@@ -429,7 +429,7 @@ Partial Public Class Form1
         Me.TabControl1.Anchor = (((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right)
-        Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.AccelerationTb, Me.Angle, Me.Area, Me.Density, Me.Energy, Me.Enthalpy, Me.EnthalpyVol, Me.Entropy, Me.Length, Me.Mass, Me.MassFlow, Me.Momentum, Me.MomentInertia, Me.Pressure, Me.Power, Me.Flow, Me.Force, Me.Frequency, Me.HeatCapacity, Me.HeatFlux, Me.HeatTransferCoefficient, Me.HeatRate, Me.Stress, Me.SurfaceTension, Me.Temperature, Me.ThermalConductivity, Me.Torque, Me.VelocityAngular, Me.VelocityLinear, Me.Viscocityabsolute, Me.Viscositykinematic, Me.Volume})
+        Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.AccelerationTb, Me.Angle, Me.Area, Me.Density, Me.Energy, Me.Enthalpy, Me.EnthalpyVol, Me.Entropy, Me.Length, Me.Mass, Me.MassFlow, Me.Momentum, Me.MomentInertia, Me.Pressure, Me.Power, Me.Flow, Me.Force, Me.Frequency, Me.HeatCapacity, Me.HeatFlux, Me.HeatTransferCoefficient, Me.HeatRate, Me.Stress, Me.SurfaceTension, Me.Temperature, Me.ThermalConductivity, Me.Torque, Me.VelocityAngular, Me.VelocityLinear, Me.ViscosityAbsolute, Me.ViscosityKinematic, Me.Volume})
         Me.TabControl1.Multiline = True
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
@@ -865,17 +865,17 @@ Partial Public Class Form1
         'Mass
         '
         Me.Mass.AutoScroll = True
-        Me.Mass.Controls.AddRange(New System.Windows.Forms.Control() {Me.OutputMlb, Me.InputmLb, Me.Button19, Me.OutputmTxt, Me.InputmTxt, Me.GroupBox37, Me.GroupBox38})
+        Me.Mass.Controls.AddRange(New System.Windows.Forms.Control() {Me.OutputmLb, Me.InputmLb, Me.Button19, Me.OutputmTxt, Me.InputmTxt, Me.GroupBox37, Me.GroupBox38})
         Me.Mass.Location = New System.Drawing.Point(4, 40)
         Me.Mass.Name = "Mass"
         Me.Mass.Size = New System.Drawing.Size(402, 376)
         Me.Mass.TabIndex = 17
         Me.Mass.Text = "Mass"
         '
-        'OutputMlb
+        'OutputmLb
         '
-        Me.OutputMlb.Location = New System.Drawing.Point(336, 200)
-        Me.OutputMlb.Name = "OutputMlb"
+        Me.OutputmLb.Location = New System.Drawing.Point(336, 200)
+        Me.OutputmLb.Name = "OutputmLb"
         Me.InitializeComponentPart2()
         Me.InitializeComponentPart3()
         Me.InitializeComponentPart4()

@@ -8,10 +8,10 @@ Partial Public Class Form1
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
         '
-        'OutputMlb
+        'OutputmLb
         '
-        Me.OutputMlb.Size = New System.Drawing.Size(64, 24)
-        Me.OutputMlb.TabIndex = 21
+        Me.OutputmLb.Size = New System.Drawing.Size(64, 24)
+        Me.OutputmLb.TabIndex = 21
         '
         'InputmLb
         '
@@ -424,19 +424,19 @@ Partial Public Class Form1
         'Density
         '
         Me.Density.AutoScroll = True
-        Me.Density.Controls.AddRange(New System.Windows.Forms.Control() {Me.OutputdenLib, Me.InputdenLb, Me.Button3, Me.OutputdenTxt, Me.InputdenTxt, Me.GroupBox5, Me.GroupBox6})
+        Me.Density.Controls.AddRange(New System.Windows.Forms.Control() {Me.OutputdenLb, Me.InputdenLb, Me.Button3, Me.OutputdenTxt, Me.InputdenTxt, Me.GroupBox5, Me.GroupBox6})
         Me.Density.Location = New System.Drawing.Point(4, 22)
         Me.Density.Name = "Density"
         Me.Density.Size = New System.Drawing.Size(402, 394)
         Me.Density.TabIndex = 3
         Me.Density.Text = "Density"
         '
-        'OutputdenLib
+        'OutputdenLb
         '
-        Me.OutputdenLib.Location = New System.Drawing.Point(336, 200)
-        Me.OutputdenLib.Name = "OutputdenLib"
-        Me.OutputdenLib.Size = New System.Drawing.Size(64, 24)
-        Me.OutputdenLib.TabIndex = 26
+        Me.OutputdenLb.Location = New System.Drawing.Point(336, 200)
+        Me.OutputdenLb.Name = "OutputdenLb"
+        Me.OutputdenLb.Size = New System.Drawing.Size(64, 24)
+        Me.OutputdenLb.TabIndex = 26
         '
         'InputdenLb
         '
@@ -471,7 +471,7 @@ Partial Public Class Form1
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.AddRange(New System.Windows.Forms.Control() {Me.DensoutLis})
+        Me.GroupBox5.Controls.AddRange(New System.Windows.Forms.Control() {Me.OutputdenLis})
         Me.GroupBox5.Location = New System.Drawing.Point(224, 8)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(164, 180)
@@ -479,17 +479,17 @@ Partial Public Class Form1
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "Output"
         '
-        'DensoutLis
+        'OutputdenLis
         '
-        Me.DensoutLis.Items.AddRange(New Object() {"lb/ft^3", "lb/in^3", "lb/US gal", "lb/UK gal", "kg/m^3", "g/l", "g/cm^3", "slug/ft^3"})
-        Me.DensoutLis.Location = New System.Drawing.Point(8, 20)
-        Me.DensoutLis.Name = "DensoutLis"
-        Me.DensoutLis.Size = New System.Drawing.Size(150, 147)
-        Me.DensoutLis.TabIndex = 0
+        Me.OutputdenLis.Items.AddRange(New Object() {"lb/ft^3", "lb/in^3", "lb/US gal", "lb/UK gal", "kg/m^3", "g/l", "g/cm^3", "slug/ft^3"})
+        Me.OutputdenLis.Location = New System.Drawing.Point(8, 20)
+        Me.OutputdenLis.Name = "OutputdenLis"
+        Me.OutputdenLis.Size = New System.Drawing.Size(150, 147)
+        Me.OutputdenLis.TabIndex = 0
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.AddRange(New System.Windows.Forms.Control() {Me.DensinLis})
+        Me.GroupBox6.Controls.AddRange(New System.Windows.Forms.Control() {Me.InputdenLis})
         Me.GroupBox6.Location = New System.Drawing.Point(16, 8)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -498,13 +498,13 @@ Partial Public Class Form1
         Me.GroupBox6.TabStop = False
         Me.GroupBox6.Text = "Input"
         '
-        'DensinLis
+        'InputdenLis
         '
-        Me.DensinLis.Items.AddRange(New Object() {"lb/ft^3", "lb/in^3", "lb/US gal", "lb/UK gal", "kg/m^3", "g/l", "g/cm^3", "slug/ft^3"})
-        Me.DensinLis.Location = New System.Drawing.Point(8, 16)
-        Me.DensinLis.Name = "DensinLis"
-        Me.DensinLis.Size = New System.Drawing.Size(150, 147)
-        Me.DensinLis.TabIndex = 0
+        Me.InputdenLis.Items.AddRange(New Object() {"lb/ft^3", "lb/in^3", "lb/US gal", "lb/UK gal", "kg/m^3", "g/l", "g/cm^3", "slug/ft^3"})
+        Me.InputdenLis.Location = New System.Drawing.Point(8, 16)
+        Me.InputdenLis.Name = "InputdenLis"
+        Me.InputdenLis.Size = New System.Drawing.Size(150, 147)
+        Me.InputdenLis.TabIndex = 0
         '
         'Energy
         '

@@ -296,13 +296,13 @@ Partial Public Class Form1
         Me.OutputvlLis.Name = "OutputvlLis"
         Me.OutputvlLis.Size = New System.Drawing.Size(150, 147)
         Me.OutputvlLis.TabIndex = 0
-        Me.Viscocityabsolute.AutoScroll = True
-        Me.Viscocityabsolute.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button29, Me.OutputvisaTxt, Me.GroupBox57, Me.OutputvisaLb, Me.InputvisaLb, Me.InputvisaTxt, Me.GroupBox58})
-        Me.Viscocityabsolute.Location = New System.Drawing.Point(4, 112)
-        Me.Viscocityabsolute.Name = "Viscocityabsolute"
-        Me.Viscocityabsolute.Size = New System.Drawing.Size(402, 304)
-        Me.Viscocityabsolute.TabIndex = 32
-        Me.Viscocityabsolute.Text = "Viscosity(dynamic)"
+        Me.ViscosityAbsolute.AutoScroll = True
+        Me.ViscosityAbsolute.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button29, Me.OutputvisaTxt, Me.GroupBox57, Me.OutputvisaLb, Me.InputvisaLb, Me.InputvisaTxt, Me.GroupBox58})
+        Me.ViscosityAbsolute.Location = New System.Drawing.Point(4, 112)
+        Me.ViscosityAbsolute.Name = "ViscosityAbsolute"
+        Me.ViscosityAbsolute.Size = New System.Drawing.Size(402, 304)
+        Me.ViscosityAbsolute.TabIndex = 32
+        Me.ViscosityAbsolute.Text = "Viscosity(dynamic)"
         Me.Button29.Location = New System.Drawing.Point(160, 240)
         Me.Button29.Name = "Button29"
         Me.Button29.TabIndex = 12
@@ -351,13 +351,13 @@ Partial Public Class Form1
         Me.OutputvisaLis.Name = "OutputvisaLis"
         Me.OutputvisaLis.Size = New System.Drawing.Size(150, 147)
         Me.OutputvisaLis.TabIndex = 0
-        Me.Viscositykinematic.AutoScroll = True
-        Me.Viscositykinematic.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button30, Me.OutputviskTxt, Me.GroupBox59, Me.OutputviskLb, Me.InputviskLb, Me.InputviskTxt, Me.GroupBox60})
-        Me.Viscositykinematic.Location = New System.Drawing.Point(4, 112)
-        Me.Viscositykinematic.Name = "Viscositykinematic"
-        Me.Viscositykinematic.Size = New System.Drawing.Size(402, 304)
-        Me.Viscositykinematic.TabIndex = 29
-        Me.Viscositykinematic.Text = "Viscosity (kinematic)"
+        Me.ViscosityKinematic.AutoScroll = True
+        Me.ViscosityKinematic.Controls.AddRange(New System.Windows.Forms.Control() {Me.Button30, Me.OutputviskTxt, Me.GroupBox59, Me.OutputviskLb, Me.InputviskLb, Me.InputviskTxt, Me.GroupBox60})
+        Me.ViscosityKinematic.Location = New System.Drawing.Point(4, 112)
+        Me.ViscosityKinematic.Name = "ViscosityKinematic"
+        Me.ViscosityKinematic.Size = New System.Drawing.Size(402, 304)
+        Me.ViscosityKinematic.TabIndex = 29
+        Me.ViscosityKinematic.Text = "Viscosity (kinematic)"
         Me.Button30.Location = New System.Drawing.Point(160, 240)
         Me.Button30.Name = "Button30"
         Me.Button30.TabIndex = 19

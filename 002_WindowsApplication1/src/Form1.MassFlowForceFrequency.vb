@@ -201,7 +201,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputfoTxt.TextChanged
+    Private Sub OutputfoTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputfoTxt.TextChanged
 
     End Sub
 
@@ -209,15 +209,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox2_TextChanged_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputfoTxt.TextChanged
+    Private Sub InputfoTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputfoTxt.TextChanged
 
     End Sub
 
-    Private Sub Label1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputfoLb.Click
+    Private Sub OutputfoLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputfoLb.Click
 
     End Sub
 
-    Private Sub Label2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputfoLb.Click
+    Private Sub InputfoLb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputfoLb.Click
 
     End Sub
 

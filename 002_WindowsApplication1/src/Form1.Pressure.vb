@@ -942,26 +942,5 @@ Partial Public Class Form1
             ' shows the previous result.
             OutputprTxt.Text = Outp
         End If
-        Dim ua As Integer
-        Dim ub As Integer
-        Dim uc As Integer
-        Dim ud As Integer
-        Dim ue As Integer
-        Dim uf As Integer
-        Dim ug As Integer
-        Dim uh As Integer
-        Dim ui As Integer
-        Dim uj As Integer
-        Dim uk As Integer
-        Dim ul As Integer
-        Dim um As Integer
-        Dim un As Integer
-        Dim uo As Integer
-        Dim up As Integer
-        Dim uq As Integer
-        Dim ur As Integer
-        Dim us As Integer
-        Dim ut As Integer
-        Dim uu As Integer
     End Sub
 End Class

@@ -34,7 +34,7 @@ Partial Public Class Form1
             Case 0
                 Select Case j
                     Case 0
-                        Outp = CSng(Inp)
+                        Outp = Inp
                     Case 1
                         ' Inp is a String, so this multiplication relies on late conversion to
                         ' Double before the result narrows into Single. An input of 2 gives 24.
@@ -236,7 +236,7 @@ Partial Public Class Form1
             Case 0
                 Select Case j
                     Case 0
-                        Outp = CSng(Inp)
+                        Outp = Inp
                     Case 1
                         ' For example, 212 entered at index 0 gives (212 - 32) / 1.8 = 100 at
                         ' index 1, and the case from 1 to 0 maps 100 back to 212.

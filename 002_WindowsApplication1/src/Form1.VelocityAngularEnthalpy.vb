@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' rad/min, 3 rad/s, 4 deg/min, 5 deg/s. The factors show this: 0 to 1 divides by 60, and 0 to
     ''' 2 multiplies by 2π. Both lists must keep this order or every result is wrong.
     ''' </summary>
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         InputvaLb.Text = InputvaLis.SelectedItem
         OutputvaLb.Text = OutputvaLis.SelectedItem
@@ -19,7 +19,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         Inp = InputvaTxt.Text
-        ' This check runs before any CSng or CDbl, so those conversions only see text that
+        ' This check runs before any conversion, so the conversions only see text that
         ' IsNumeric accepted.
         If IsNumeric(Inp) = False Then
             MessageBox.Show("Input value is not a number")
@@ -37,104 +37,104 @@ Partial Public Class Form1
                     Case 0
                         ' Source and target are the same unit, so the value passes through, only
                         ' narrowed to Single.
-                        Outp = CSng(Inp)
+                        Outp = Inp
 
                     Case 1
-                        Outp = CDbl(Inp) * 0.0166666667
+                        Outp = Inp * 0.0166666667
 
                     Case 2
-                        Outp = CDbl(Inp) * 6.283185307
+                        Outp = Inp * 6.283185307
 
                     Case 3
-                        Outp = CDbl(Inp) * 0.104719755
+                        Outp = Inp * 0.104719755
 
                     Case 4
-                        Outp = CDbl(Inp) * 360
+                        Outp = Inp * 360
 
                     Case 5
-                        Outp = CDbl(Inp) * 6
+                        Outp = Inp * 6
                 End Select
 
             Case 1
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 60
+                        Outp = Inp * 60
                     Case 1
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
 
                     Case 2
-                        Outp = CDbl(Inp) * 376.991118431
+                        Outp = Inp * 376.991118431
                     Case 3
-                        Outp = CDbl(Inp) * 6.283185307
+                        Outp = Inp * 6.283185307
                     Case 4
-                        Outp = CDbl(Inp) * 21600
+                        Outp = Inp * 21600
                     Case 5
-                        Outp = CDbl(Inp) * 360
+                        Outp = Inp * 360
                 End Select
 
             Case 2
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.159154943
+                        Outp = Inp * 0.159154943
                     Case 1
-                        Outp = CDbl(Inp) * 0.00265258238
+                        Outp = Inp * 0.00265258238
                     Case 2
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 3
-                        Outp = CDbl(Inp) * 0.0166666667
+                        Outp = Inp * 0.0166666667
                     Case 4
-                        Outp = CDbl(Inp) * 57.295779513
+                        Outp = Inp * 57.295779513
                     Case 5
-                        Outp = CDbl(Inp) * 0.954929659
+                        Outp = Inp * 0.954929659
                 End Select
 
             Case 3
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 9.549296586
+                        Outp = Inp * 9.549296586
                     Case 1
-                        Outp = CDbl(Inp) * 0.159154943
+                        Outp = Inp * 0.159154943
                     Case 2
-                        Outp = CDbl(Inp) * 60
+                        Outp = Inp * 60
                     Case 3
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 4
-                        Outp = CDbl(Inp) * 3437.746770785
+                        Outp = Inp * 3437.746770785
                     Case 5
-                        Outp = CDbl(Inp) * 57.295779513
+                        Outp = Inp * 57.295779513
                 End Select
 
             Case 4
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.00277777778
+                        Outp = Inp * 0.00277777778
                     Case 1
-                        Outp = CDbl(Inp) * 0.0000462962963
+                        Outp = Inp * 0.0000462962963
                     Case 2
-                        Outp = CDbl(Inp) * 0.0174532925
+                        Outp = Inp * 0.0174532925
                     Case 3
-                        Outp = CDbl(Inp) * 0.000290888209
+                        Outp = Inp * 0.000290888209
                     Case 4
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 5
-                        Outp = CDbl(Inp) * 0.0166666667
+                        Outp = Inp * 0.0166666667
                 End Select
 
             Case 5
                 Select Case j
 
                     Case 0
-                        Outp = CDbl(Inp) * 0.166666667
+                        Outp = Inp * 0.166666667
                     Case 1
-                        Outp = CDbl(Inp) * 0.00277777778
+                        Outp = Inp * 0.00277777778
                     Case 2
-                        Outp = CDbl(Inp) * 1.047197551
+                        Outp = Inp * 1.047197551
                     Case 3
-                        Outp = CDbl(Inp) * 0.0174532925
+                        Outp = Inp * 0.0174532925
                     Case 4
-                        Outp = CDbl(Inp) * 60
+                        Outp = Inp * 60
                     Case 5
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                 End Select
 
         End Select
@@ -170,179 +170,179 @@ Partial Public Class Form1
             Case 0
                 Select Case j
                     Case 0
-                        Outp = CSng(Inp)
+                        Outp = Inp
                     Case 1
-                        Outp = CDbl(Inp) * 0.002326
+                        Outp = Inp * 0.002326
                     Case 2
-                        Outp = CDbl(Inp) * 2.326
+                        Outp = Inp * 2.326
                     Case 3
-                        Outp = CDbl(Inp) * 2326
+                        Outp = Inp * 2326
                     Case 4
-                        Outp = CDbl(Inp) * 2.326
+                        Outp = Inp * 2.326
                     Case 5
                         ' One J/g is 10^7 erg/g, so 2.326 J/g per BTU/lb gives 23,260,000.
-                        Outp = CDbl(Inp) * 23260000
+                        Outp = Inp * 23260000
                     Case 6
-                        Outp = CDbl(Inp) * 0.555927342
+                        Outp = Inp * 0.555927342
                     Case 7
-                        Outp = CDbl(Inp) * 0.555927342
+                        Outp = Inp * 0.555927342
                     Case 8
-                        Outp = CDbl(Inp) * 252.164400722
+                        Outp = Inp * 252.164400722
                 End Select
 
             Case 1
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 429.922613929
+                        Outp = Inp * 429.922613929
                     Case 1
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 2
-                        Outp = CDbl(Inp) * 1000
+                        Outp = Inp * 1000
                     Case 3
-                        Outp = CDbl(Inp) * 1000000
+                        Outp = Inp * 1000000
                     Case 4
-                        Outp = CDbl(Inp) * 1000
+                        Outp = Inp * 1000
                     Case 5
                         ' One MJ/kg is 1000 J/g, and 1000 × 10^7 erg/g gives 1E+10.
-                        Outp = CDbl(Inp) * 10000000000.0
+                        Outp = Inp * 10000000000.0
                     Case 6
-                        Outp = CDbl(Inp) * 239.005736138
+                        Outp = Inp * 239.005736138
                     Case 7
-                        Outp = CDbl(Inp) * 239.005736138
+                        Outp = Inp * 239.005736138
                     Case 8
-                        Outp = CDbl(Inp) * 108411.178298279
+                        Outp = Inp * 108411.178298279
                 End Select
 
             Case 2
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.429922614
+                        Outp = Inp * 0.429922614
                     Case 1
-                        Outp = CDbl(Inp) * 0.001
+                        Outp = Inp * 0.001
                     Case 2
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 3
-                        Outp = CDbl(Inp) * 1000
+                        Outp = Inp * 1000
                     Case 4
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 5
-                        Outp = CDbl(Inp) * 10000000
+                        Outp = Inp * 10000000
                     Case 6
-                        Outp = CDbl(Inp) * 0.239005736
+                        Outp = Inp * 0.239005736
                     Case 7
-                        Outp = CDbl(Inp) * 0.239005736
+                        Outp = Inp * 0.239005736
                     Case 8
-                        Outp = CDbl(Inp) * 108.411178298
+                        Outp = Inp * 108.411178298
                 End Select
 
             Case 3
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.000429922614
+                        Outp = Inp * 0.000429922614
                     Case 1
-                        Outp = CDbl(Inp) * 0.000001
+                        Outp = Inp * 0.000001
                     Case 2
-                        Outp = CDbl(Inp) * 0.001
+                        Outp = Inp * 0.001
                     Case 3
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 4
-                        Outp = CDbl(Inp) * 0.001
+                        Outp = Inp * 0.001
                     Case 5
-                        Outp = CDbl(Inp) * 10000
+                        Outp = Inp * 10000
                     Case 6
-                        Outp = CDbl(Inp) * 0.000239005736
+                        Outp = Inp * 0.000239005736
                     Case 7
-                        Outp = CDbl(Inp) * 0.000239005736
+                        Outp = Inp * 0.000239005736
                     Case 8
-                        Outp = CDbl(Inp) * 0.108411178
+                        Outp = Inp * 0.108411178
                 End Select
 
             Case 4
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.429922614
+                        Outp = Inp * 0.429922614
                     Case 1
-                        Outp = CDbl(Inp) * 0.001
+                        Outp = Inp * 0.001
                     Case 2
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 3
-                        Outp = CDbl(Inp) * 1000
+                        Outp = Inp * 1000
                     Case 4
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 5
-                        Outp = CDbl(Inp) * 10000000
+                        Outp = Inp * 10000000
                     Case 6
-                        Outp = CDbl(Inp) * 0.239005736
+                        Outp = Inp * 0.239005736
                     Case 7
-                        Outp = CDbl(Inp) * 0.239005736
+                        Outp = Inp * 0.239005736
                     Case 8
-                        Outp = CDbl(Inp) * 108.411178298
+                        Outp = Inp * 108.411178298
                 End Select
 
             Case 5
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 4.29922613929E-08
+                        Outp = Inp * 4.29922613929E-08
                     Case 1
-                        Outp = CDbl(Inp) * 1.0E-10
+                        Outp = Inp * 1.0E-10
                     Case 2
-                        Outp = CDbl(Inp) * 1.0E-07
+                        Outp = Inp * 1.0E-07
                     Case 3
-                        Outp = CDbl(Inp) * 0.0001
+                        Outp = Inp * 0.0001
                     Case 4
-                        Outp = CDbl(Inp) * 1.0E-07
+                        Outp = Inp * 1.0E-07
                     Case 5
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 6
-                        Outp = CDbl(Inp) * 2.39005736138E-08
+                        Outp = Inp * 2.39005736138E-08
                     Case 7
-                        Outp = CDbl(Inp) * 2.39005736138E-08
+                        Outp = Inp * 2.39005736138E-08
                     Case 8
-                        Outp = CDbl(Inp) * 1.08411178E-05
+                        Outp = Inp * 1.08411178E-05
                 End Select
 
             Case 6
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 1.798796217
+                        Outp = Inp * 1.798796217
                     Case 1
-                        Outp = CDbl(Inp) * 0.004184
+                        Outp = Inp * 0.004184
                     Case 2
-                        Outp = CDbl(Inp) * 4.184
+                        Outp = Inp * 4.184
                     Case 3
-                        Outp = CDbl(Inp) * 4184
+                        Outp = Inp * 4184
                     Case 4
-                        Outp = CDbl(Inp) * 4.184
+                        Outp = Inp * 4.184
                     Case 5
-                        Outp = CDbl(Inp) * 41840000
+                        Outp = Inp * 41840000
                     Case 6
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 7
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 8
-                        Outp = CDbl(Inp) * 453.59237
+                        Outp = Inp * 453.59237
                 End Select
 
             Case 7
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 1.798796217
+                        Outp = Inp * 1.798796217
                     Case 1
-                        Outp = CDbl(Inp) * 0.004184
+                        Outp = Inp * 0.004184
                     Case 2
-                        Outp = CDbl(Inp) * 4.184
+                        Outp = Inp * 4.184
                     Case 3
-                        Outp = CDbl(Inp) * 4184
+                        Outp = Inp * 4184
                     Case 4
-                        Outp = CDbl(Inp) * 4.184
+                        Outp = Inp * 4.184
                     Case 5
-                        Outp = CDbl(Inp) * 41840000
+                        Outp = Inp * 41840000
                     Case 6
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 7
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                     Case 8
-                        Outp = CDbl(Inp) * 453.59237
+                        Outp = Inp * 453.59237
                 End Select
 
             ' The cal/lb row is the reverse of the cal/lb column, for example 1 / 453.59237 =
@@ -350,28 +350,28 @@ Partial Public Class Form1
             Case 8
                 Select Case j
                     Case 0
-                        Outp = CDbl(Inp) * 0.00396566683
+                        Outp = Inp * 0.00396566683
                     Case 1
-                        Outp = CDbl(Inp) * 9.22414104982E-06
+                        Outp = Inp * 9.22414104982E-06
                     Case 2
-                        Outp = CDbl(Inp) * 0.00922414105
+                        Outp = Inp * 0.00922414105
                     Case 3
-                        Outp = CDbl(Inp) * 9.22414105
+                        Outp = Inp * 9.22414105
                     Case 4
-                        Outp = CDbl(Inp) * 0.00922414105
+                        Outp = Inp * 0.00922414105
                     Case 5
-                        Outp = CDbl(Inp) * 92241.410498153
+                        Outp = Inp * 92241.410498153
                     Case 6
-                        Outp = CDbl(Inp) * 0.00220462262
+                        Outp = Inp * 0.00220462262
                     Case 7
-                        Outp = CDbl(Inp) * 0.00220462262
+                        Outp = Inp * 0.00220462262
                     Case 8
-                        Outp = CDbl(Inp) * 1
+                        Outp = Inp * 1
                 End Select
         End Select
         OutputentmTxt.Text = Outp
     End Sub
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputentvTxt.TextChanged
+    Private Sub OutputentvTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputentvTxt.TextChanged
 
     End Sub
     Private Sub GroupBox16_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox16.Enter
@@ -382,16 +382,16 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputentvLb.Click
+    Private Sub InputentvLb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InputentvLb.Click
 
 
     End Sub
 
-    Private Sub Label1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles OutputentvLb.Click
+    Private Sub OutputentvLb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OutputentvLb.Click
 
     End Sub
 
-    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputentvTxt.TextChanged
+    Private Sub InputentvTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputentvTxt.TextChanged
 
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public Class Form1
         ' depend on regional settings.
         If Not IsNumeric(Inp) Then
             ' The second argument is the caption, so the box is titled "0".
-            MessageBox.Show("Input value is not a number", CType(0, String))
+            MessageBox.Show("Input value is not a number", "0")
             Exit Sub
         End If
         ' Outer case picks the source unit and inner case the target unit. Each factor is how many

@@ -24,17 +24,13 @@ Partial Public Class Form1
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents InputvlLb As System.Windows.Forms.Label
     Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents DensinLis As System.Windows.Forms.ListBox
-    Friend WithEvents DensoutLis As System.Windows.Forms.ListBox
+    Friend WithEvents InputdenLis As System.Windows.Forms.ListBox
+    Friend WithEvents OutputdenLis As System.Windows.Forms.ListBox
     Friend WithEvents InputdenTxt As System.Windows.Forms.TextBox
     Friend WithEvents InputvlLis As System.Windows.Forms.ListBox
     Friend WithEvents OutputdenTxt As System.Windows.Forms.TextBox
     Friend WithEvents InputdenLb As System.Windows.Forms.Label
-    ''' <summary>
-    ''' OutputdenLib is declared as a Label even though its name ends differently from the other Lb
-    ''' fields.
-    ''' </summary>
-    Friend WithEvents OutputdenLib As System.Windows.Forms.Label
+    Friend WithEvents OutputdenLb As System.Windows.Forms.Label
     Friend WithEvents OutputvaLb As System.Windows.Forms.Label
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
@@ -59,7 +55,7 @@ Partial Public Class Form1
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Volume As System.Windows.Forms.TabPage
-    Friend WithEvents Viscositykinematic As System.Windows.Forms.TabPage
+    Friend WithEvents ViscosityKinematic As System.Windows.Forms.TabPage
     Friend WithEvents VelocityLinear As System.Windows.Forms.TabPage
     Friend WithEvents InputvaTxt As System.Windows.Forms.TextBox
     Friend WithEvents VelocityAngular As System.Windows.Forms.TabPage
@@ -148,11 +144,7 @@ Partial Public Class Form1
     Friend WithEvents GroupBox57 As System.Windows.Forms.GroupBox
     Friend WithEvents OutputvisaTxt As System.Windows.Forms.TextBox
     Friend WithEvents Button29 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Viscocityabsolute is the field name as declared. Code that refers to this tab page must use
-    ''' this exact spelling.
-    ''' </summary>
-    Friend WithEvents Viscocityabsolute As System.Windows.Forms.TabPage
+    Friend WithEvents ViscosityAbsolute As System.Windows.Forms.TabPage
     Friend WithEvents InputtmpLis As System.Windows.Forms.ListBox
     Friend WithEvents GroupBox56 As System.Windows.Forms.GroupBox
     Friend WithEvents OutputtmpLis As System.Windows.Forms.ListBox
@@ -243,11 +235,7 @@ Partial Public Class Form1
     Friend WithEvents OutputmTxt As System.Windows.Forms.TextBox
     Friend WithEvents Button19 As System.Windows.Forms.Button
     Friend WithEvents InputmLb As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Because the lookup ignores case, OutputMlb and OutputmLb are the same name. A second field
-    ''' spelled with the other case cannot be declared.
-    ''' </summary>
-    Friend WithEvents OutputMlb As System.Windows.Forms.Label
+    Friend WithEvents OutputmLb As System.Windows.Forms.Label
     Friend WithEvents InputlLis As System.Windows.Forms.ListBox
     Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
     Friend WithEvents OutputlLis As System.Windows.Forms.ListBox
