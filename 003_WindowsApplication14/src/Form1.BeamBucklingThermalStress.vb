@@ -15,31 +15,31 @@ Partial Public Class Form1
                     TxtP.Text = ""
                     TxtP.Focus()
                 Else
-                    P = CSng(TxtP.Text)
+                    P = TxtP.Text
                     If IsNumeric(Txtba.Text) = False Then
                         MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
-                        a = CSng(Txtba.Text)
+                        a = Txtba.Text
                         If IsNumeric(TxtL.Text) = False Then
                             MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
-                            L = CSng(TxtL.Text)
+                            L = TxtL.Text
                             If IsNumeric(TxtE.Text) = False Then
                                 MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
-                                Ec = CSng(TxtE.Text)
+                                Ec = TxtE.Text
                                 If IsNumeric(TxtI.Text) = False Then
                                     MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
-                                    I = CSng(TxtI.Text)
+                                    I = TxtI.Text
                                     b = L - a
                                     ' Example: P=10, L=3, a=1 gives b=2, so the factor is
                                     ' ((1-4/9)^3)^0.5 = 0.4141 and varDispl =
@@ -61,25 +61,25 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 ' Example: q=1, L=2 gives -(5*16/384)/(E*I) = -0.2083/(E*I),
                                 ' reported at L/2 = 1.
                                 varDispl = -(5 * q * L ^ 4 / (384 * Ec * I))
@@ -94,31 +94,31 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(Txtba.Text) = False Then
                         MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
-                        a = CSng(Txtba.Text)
+                        a = Txtba.Text
                         If IsNumeric(TxtL.Text) = False Then
                             MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
-                            L = CSng(TxtL.Text)
+                            L = TxtL.Text
                             If IsNumeric(TxtE.Text) = False Then
                                 MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
-                                Ec = CSng(TxtE.Text)
+                                Ec = TxtE.Text
                                 If IsNumeric(TxtI.Text) = False Then
                                     MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
-                                    I = CSng(TxtI.Text)
+                                    I = TxtI.Text
                                     b = L - a
                                     ' Example: a=L/2 gives the bracket 4-3.5+0.75 = 1.25. With a=L
                                     ' it gives 4-7+3 = 0.
@@ -135,25 +135,25 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 b = L - a
                                 varDispl = -0.00652 * (q * L ^ 4 / (Ec * I))
                                 varXdispl = 0.5193 * L
@@ -167,25 +167,25 @@ Partial Public Class Form1
                     TxtM.Text = ""
                     TxtM.Focus()
                 Else
-                    M = CSng(TxtM.Text)
+                    M = TxtM.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 b = L - a
                                 ' Example: M=4, L=2 gives -(16/2)/(E*I) = -8/(E*I).
                                 varDispl = -(M * L ^ 2 / (2 * Ec * I))
@@ -200,25 +200,25 @@ Partial Public Class Form1
                     TxtP.Text = ""
                     TxtP.Focus()
                 Else
-                    P = CSng(TxtP.Text)
+                    P = TxtP.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 ' Example: P=1, L=3 gives -(27/3)/(E*I) = -9/(E*I).
                                 varDispl = -(P * L ^ 3 / (3 * Ec * I))
                                 varXdispl = 0
@@ -232,25 +232,25 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 ' Example: q=1, L=2 gives -(16/8)/(E*I) = -2/(E*I).
                                 varDispl = -(q * L ^ 4 / (8 * Ec * I))
                                 varXdispl = 0
@@ -264,31 +264,31 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(Txtba.Text) = False Then
                         MessageBox.Show("a value is not a number", "0")
                         Txtba.Text = ""
                         Txtba.Focus()
                     Else
-                        a = CSng(Txtba.Text)
+                        a = Txtba.Text
                         If IsNumeric(TxtL.Text) = False Then
                             MessageBox.Show("L value is not a number", "0")
                             TxtL.Text = ""
                             TxtL.Focus()
                         Else
-                            L = CSng(TxtL.Text)
+                            L = TxtL.Text
                             If IsNumeric(TxtE.Text) = False Then
                                 MessageBox.Show("E value is not a number", "0")
                                 TxtE.Text = ""
                                 TxtE.Focus()
                             Else
-                                Ec = CSng(TxtE.Text)
+                                Ec = TxtE.Text
                                 If IsNumeric(TxtI.Text) = False Then
                                     MessageBox.Show("I value is not a number", "0")
                                     TxtI.Text = ""
                                     TxtI.Focus()
                                 Else
-                                    I = CSng(TxtI.Text)
+                                    I = TxtI.Text
                                     b = L - a
                                     ' With a=0 the bracket is 3, which matches case 97. With a=L
                                     ' it is 3-4+1 = 0, so the displacement is zero.
@@ -305,25 +305,25 @@ Partial Public Class Form1
                     Txtq.Text = ""
                     Txtq.Focus()
                 Else
-                    q = CSng(Txtq.Text)
+                    q = Txtq.Text
                     If IsNumeric(TxtL.Text) = False Then
                         MessageBox.Show("L value is not a number", "0")
                         TxtL.Text = ""
                         TxtL.Focus()
                     Else
-                        L = CSng(TxtL.Text)
+                        L = TxtL.Text
                         If IsNumeric(TxtE.Text) = False Then
                             MessageBox.Show("E value is not a number", "0")
                             TxtE.Text = ""
                             TxtE.Focus()
                         Else
-                            Ec = CSng(TxtE.Text)
+                            Ec = TxtE.Text
                             If IsNumeric(TxtI.Text) = False Then
                                 MessageBox.Show("I value is not a number", "0")
                                 TxtI.Text = ""
                                 TxtI.Focus()
                             Else
-                                I = CSng(TxtI.Text)
+                                I = TxtI.Text
                                 ' Example: q=1, L=2 gives -(16/30)/(E*I) = -0.533/(E*I).
                                 varDispl = -(q * L ^ 4 / (30 * Ec * I))
                                 varXdispl = 0
@@ -458,7 +458,7 @@ Partial Public Class Form1
                     Txtby.Text = ""
                     Txtby.Focus()
                 Else
-                    y = CSng(Txtby.Text)
+                    y = Txtby.Text
                     Bucklechk()
 
                     ' The bands are inclusive at their upper edge, so y/L = 0.2 gives 1.9 and 0.25
@@ -492,7 +492,7 @@ Partial Public Class Form1
                     Txtby.Text = ""
                     Txtby.Focus()
                 Else
-                    y = CSng(Txtby.Text)
+                    y = Txtby.Text
                     Bucklechk()
 
                     ' This table has one more band than case 85. For example, y/L = 0.85 gives
@@ -534,37 +534,37 @@ Partial Public Class Form1
             TxtAth.Text = ""
             TxtAth.Focus()
         Else
-            Ath = CSng(TxtAth.Text)
+            Ath = TxtAth.Text
             If IsNumeric(TxtEth.Text) = False Then
                 MessageBox.Show("E value is not a number", "0")
                 TxtEth.Text = ""
                 TxtEth.Focus()
             Else
-                Ec = CSng(TxtEth.Text)
+                Ec = TxtEth.Text
                 If IsNumeric(TxtSigma.Text) = False Then
                     MessageBox.Show("Sigma value is not a number", "0")
                     TxtSigma.Text = ""
                     TxtSigma.Focus()
                 Else
-                    Sigma = CSng(TxtSigma.Text)
+                    Sigma = TxtSigma.Text
                     If IsNumeric(TxtTi.Text) = False Then
                         MessageBox.Show("Tinitial value is not a number", "0")
                         TxtTi.Text = ""
                         TxtTi.Focus()
                     Else
-                        Tin = CSng(TxtTi.Text)
+                        Tin = TxtTi.Text
                         If IsNumeric(TxtTf.Text) = False Then
                             MessageBox.Show("Tfinal value is not a number", "0")
                             TxtTf.Text = ""
                             TxtTf.Focus()
                         Else
-                            Tfn = CSng(TxtTf.Text)
+                            Tfn = TxtTf.Text
                             If IsNumeric(TxtLth.Text) = False Then
                                 MessageBox.Show("L value is not a number", "0")
                                 TxtLth.Text = ""
                                 TxtLth.Focus()
                             Else
-                                L = CSng(TxtLth.Text)
+                                L = TxtLth.Text
                                 ' The area grows by the factor 1 + (Tfn-Tin)*Sigma. Example:
                                 ' Ath=100, Sigma=0.000012, Ti=20, Tf=70 gives 100*(1+0.0006) =
                                 ' 100.06.

@@ -5,14 +5,14 @@ Partial Class Form1
     Friend WithEvents TxtAtr As System.Windows.Forms.TextBox
     Friend WithEvents TxtDtwo As System.Windows.Forms.TextBox
     Friend WithEvents TxtPf As System.Windows.Forms.TextBox
-    Friend WithEvents LbDtree As System.Windows.Forms.Label
+    Friend WithEvents LbDthree As System.Windows.Forms.Label
     Friend WithEvents LbAtr As System.Windows.Forms.Label
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents LbAlphac As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents LEouter As System.Windows.Forms.Label
+    Friend WithEvents LbEouter As System.Windows.Forms.Label
     Friend WithEvents PctCase1 As System.Windows.Forms.PictureBox
     Friend WithEvents TxtCp As System.Windows.Forms.TextBox
     Friend WithEvents Lbh As System.Windows.Forms.Label
@@ -238,17 +238,17 @@ Partial Class Form1
         Me.TxtStress = New System.Windows.Forms.TextBox
         Me.Button6 = New System.Windows.Forms.Button
         Me.pr = New System.Windows.Forms.GroupBox
-        Me.LDone = New System.Windows.Forms.Label
+        Me.LbDone = New System.Windows.Forms.Label
         Me.TxtDone = New System.Windows.Forms.TextBox
         Me.LbDtwo = New System.Windows.Forms.Label
         Me.TxtDtwo = New System.Windows.Forms.TextBox
-        Me.LbDtree = New System.Windows.Forms.Label
+        Me.LbDthree = New System.Windows.Forms.Label
         Me.TxtDthree = New System.Windows.Forms.TextBox
         Me.LbDelta = New System.Windows.Forms.Label
         Me.TxtDelta = New System.Windows.Forms.TextBox
         Me.LbLpress = New System.Windows.Forms.Label
         Me.TxtLpress = New System.Windows.Forms.TextBox
-        Me.LEouter = New System.Windows.Forms.Label
+        Me.LbEouter = New System.Windows.Forms.Label
         Me.TxtEouter = New System.Windows.Forms.TextBox
         Me.LbEinner = New System.Windows.Forms.Label
         Me.TxtEinner = New System.Windows.Forms.TextBox
@@ -1536,7 +1536,7 @@ Partial Class Form1
         '
         'pr
         '
-        Me.pr.Controls.AddRange(New System.Windows.Forms.Control() {Me.LDone, Me.TxtDone, Me.LbDtwo, Me.TxtDtwo, Me.LbDtree, Me.TxtDthree, Me.LbDelta, Me.TxtDelta, Me.LbLpress, Me.TxtLpress, Me.LEouter, Me.TxtEouter, Me.LbEinner, Me.TxtEinner, Me.LbMuouter, Me.TxtMuouter, Me.LbMuinner, Me.TxtMuinner, Me.Lbf, Me.Txtf})
+        Me.pr.Controls.AddRange(New System.Windows.Forms.Control() {Me.LbDone, Me.TxtDone, Me.LbDtwo, Me.TxtDtwo, Me.LbDthree, Me.TxtDthree, Me.LbDelta, Me.TxtDelta, Me.LbLpress, Me.TxtLpress, Me.LbEouter, Me.TxtEouter, Me.LbEinner, Me.TxtEinner, Me.LbMuouter, Me.TxtMuouter, Me.LbMuinner, Me.TxtMuinner, Me.Lbf, Me.Txtf})
         Me.pr.Location = New System.Drawing.Point(8, 8)
         Me.pr.Name = "pr"
         Me.pr.Size = New System.Drawing.Size(300, 160)
@@ -1544,13 +1544,13 @@ Partial Class Form1
         Me.pr.TabStop = False
         Me.pr.Text = "Inputs"
         '
-        'LDone
+        'LbDone
         '
-        Me.LDone.Location = New System.Drawing.Point(8, 24)
-        Me.LDone.Name = "LDone"
-        Me.LDone.Size = New System.Drawing.Size(60, 20)
-        Me.LDone.TabIndex = 0
-        Me.LDone.Text = "Done"
+        Me.LbDone.Location = New System.Drawing.Point(8, 24)
+        Me.LbDone.Name = "LbDone"
+        Me.LbDone.Size = New System.Drawing.Size(60, 20)
+        Me.LbDone.TabIndex = 0
+        Me.LbDone.Text = "Done"
         '
         'TxtDone
         '
@@ -1576,13 +1576,13 @@ Partial Class Form1
         Me.TxtDtwo.TabIndex = 3
         Me.TxtDtwo.Text = ""
         '
-        'LbDtree
+        'LbDthree
         '
-        Me.LbDtree.Location = New System.Drawing.Point(8, 76)
-        Me.LbDtree.Name = "LbDtree"
-        Me.LbDtree.Size = New System.Drawing.Size(60, 20)
-        Me.LbDtree.TabIndex = 4
-        Me.LbDtree.Text = "Dthree"
+        Me.LbDthree.Location = New System.Drawing.Point(8, 76)
+        Me.LbDthree.Name = "LbDthree"
+        Me.LbDthree.Size = New System.Drawing.Size(60, 20)
+        Me.LbDthree.TabIndex = 4
+        Me.LbDthree.Text = "Dthree"
         '
         'TxtDthree
         '
@@ -1624,13 +1624,13 @@ Partial Class Form1
         Me.TxtLpress.TabIndex = 9
         Me.TxtLpress.Text = ""
         '
-        'LEouter
+        'LbEouter
         '
-        Me.LEouter.Location = New System.Drawing.Point(150, 24)
-        Me.LEouter.Name = "LEouter"
-        Me.LEouter.Size = New System.Drawing.Size(60, 20)
-        Me.LEouter.TabIndex = 10
-        Me.LEouter.Text = "Eouter"
+        Me.LbEouter.Location = New System.Drawing.Point(150, 24)
+        Me.LbEouter.Name = "LbEouter"
+        Me.LbEouter.Size = New System.Drawing.Size(60, 20)
+        Me.LbEouter.TabIndex = 10
+        Me.LbEouter.Text = "Eouter"
         '
         'TxtEouter
         '

@@ -367,23 +367,23 @@ Partial Public Class Form1
             TxtbL.Focus()
             Exit Sub
         End If
-        ' Only reached after IsNumeric passes for this box, so CSng gets text that reads as a
-        ' number.
-        L = CSng(TxtbL.Text)
+        ' Only reached after IsNumeric passes for this box, so the conversion gets text that
+        ' reads as a number.
+        L = TxtbL.Text
         If IsNumeric(TxtbE.Text) = False Then
             MessageBox.Show("E value is not a number", "0")
             TxtbE.Text = ""
             TxtbE.Focus()
             Exit Sub
         End If
-        Ec = CSng(TxtbE.Text)
+        Ec = TxtbE.Text
         If IsNumeric(TxtbI.Text) = False Then
             MessageBox.Show("I value is not a number", "0")
             TxtbI.Text = ""
             TxtbI.Focus()
             Exit Sub
         End If
-        I = CSng(TxtbI.Text)
+        I = TxtbI.Text
     End Sub
 
 

@@ -68,7 +68,7 @@ Partial Public Class Form1
     ''' Number stays 0 until a mode button is chosen, and in that case no Case matches and the click
     ''' does nothing.
     ''' </summary>
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click 'Puting it all together
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Select Case Number
 
             Case 31

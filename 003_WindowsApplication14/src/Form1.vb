@@ -93,7 +93,7 @@ Partial Public Class Form1
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents TxtDone As System.Windows.Forms.TextBox
-    Friend WithEvents LDone As System.Windows.Forms.Label
+    Friend WithEvents LbDone As System.Windows.Forms.Label
 
     ''' <summary>
     ''' A class-level Integer starts at 0 and keeps its value between events. Any code that reads it
