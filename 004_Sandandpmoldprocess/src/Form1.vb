@@ -17,12 +17,12 @@ Public Class Form1
     ''' End stops the process at once, so FormClosing and FormClosed handlers do not run.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        'This procedure is supposed to terminate the program
+        'This procedure terminates the program
         End
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        'This is the calculate procedure. . This is where you have to run the calculation.
+        'This is the calculate procedure.
         '===============================================================================  
         ' Form validations
         If varT = 0 Then
@@ -249,7 +249,7 @@ Public Class Form1
     ''' new values are entered.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        'This Function is supposed to clear all values from original form
+        'This procedure clears all values from the form
         'Clear the textual variables on the form
         TxtCW.Text = ""
         TxtWT.Text = ""
